@@ -1,0 +1,54 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PrintDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument As System.Drawing.Printing.PrintDocument
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPreviewDialog As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintPreview_PresenzaToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Print_PresenzaToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintPreview_AttivitaToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Print_AttivitaToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DirectoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents AmministrazioneXpTaskBox As XpTaskBox.XpTaskBox
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ReportLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
+    Friend WithEvents FestiviLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents QualificheLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents AutorizzazioniLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents UtentiLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ClientiLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents AreeLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents SediLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents SedeXpTaskBox As XpTaskBox.XpTaskBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents SedeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Periodo_AnnoXpTaskBox As XpTaskBox.XpTaskBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Anno_PeriodoNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents UtentiXpTaskBox As XpTaskBox.XpTaskBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents RubricaXpTaskBox As XpTaskBox.XpTaskBox
+    Friend WithEvents TableLayoutPanel8 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Dipendenti_RubricaRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Aziende_RubricaRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Privati_RubricaRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Tutti_RubricaRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents AttivitaXpTaskBox As XpTaskBox.XpTaskBox
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Chiuse_AttivitaRadioButton As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,55 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cod_Qualifica_UtenteSedeColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents Cod_Sede_UtenteSedeColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents Cod_Autorizzazione_UtenteSedeColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cod_Cliente_AreaClienteColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents Scheda_UtentiSplitContainer As System.Windows.Forms.SplitContainer
+    Friend WithEvents LavoriUtenteDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents LavoriUtenteBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripLabel13 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton70 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton71 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator60 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBox14 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator61 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton72 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton73 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator62 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton74 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton75 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton76 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton77 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator63 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton78 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents LavoriUtenteToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents LavoriUtenteToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Resize_Lavori_UtenteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip6 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel18 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton80 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cod_Utente_LavoriUtenteColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cod_Attivita_LavoriUtenteColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Presenze_UtenteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SelezionaArea_Button As System.Windows.Forms.Button
+    Friend WithEvents MioBellanorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MieAttivitàToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Attivita_UtenteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SelezionaAttivita_Button As System.Windows.Forms.Button
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents MarginiStampaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Current_BS As System.Windows.Forms.BindingSource
+End Class
