@@ -33,8 +33,8 @@ Namespace DBBellanorDataSetTableAdapters
             Dim chiavi = table.PrimaryKey.Select(Function(c) c.ColumnName)
             Dim testo As String = "SELECT " & String.Join(", ", colonne) & " FROM " & Nome_Tabella(table) & filtro & " ORDER BY " & String.Join(", ", chiavi)
             Dim adapter As New OleDbDataAdapter(testo, New OleDbConnection(My.Settings.DBBellanorConnectionString))
-            For Each valore As Object In valori
-                adapter.SelectCommand.Parameters.AddWithValue("@Valore", valore)
+            For n As Integer = 0 To valori.Length - 1
+                adapter.SelectCommand.Parameters.AddWithValue("@Valore" & n, valori(n))
             Next
             If ClearBeforeFill Then table.Clear()
             Return adapter.Fill(table)

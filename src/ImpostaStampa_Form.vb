@@ -101,11 +101,10 @@ Partial Public Class ImpostaStampa_Form
 
   Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
     If Valida_Form() = False Then
-      ' None overrides the OK button's DialogResult, so the dialog stays open.
       Me.DialogResult = Windows.Forms.DialogResult.None
       Exit Sub
     End If
-
+    Me.DialogResult = Windows.Forms.DialogResult.OK
   End Sub
 
 

@@ -109,7 +109,6 @@ Partial Class Login_Form
         '
         'Nuovo_UtenteButton
         '
-        Me.Nuovo_UtenteButton.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Nuovo_UtenteButton.Location = New System.Drawing.Point(8, 5)
         Me.Nuovo_UtenteButton.Name = "Nuovo_UtenteButton"
         Me.Nuovo_UtenteButton.Size = New System.Drawing.Size(94, 28)
@@ -130,7 +129,6 @@ Partial Class Login_Form
         '
         'OK
         '
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK.Image = My.Resources.Resources.Ok
         Me.OK.Location = New System.Drawing.Point(119, 5)
         Me.OK.Name = "OK"

@@ -108,6 +108,7 @@ Public Class Login_Form
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             objData.User_ID = View_Utenti.Item(0).Item(0)
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
@@ -138,6 +139,7 @@ Public Class Login_Form
                     Contatto_Row.Cod_Utente_Dipendente = objData.User_ID
 
                     objData.Add_Row_Contatti(Contatto_Row)
+                    Me.DialogResult = Windows.Forms.DialogResult.OK
                 Else
                     Me.DialogResult = Windows.Forms.DialogResult.None
                 End If

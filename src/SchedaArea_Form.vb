@@ -144,9 +144,8 @@ Public Class SchedaArea_Form
 
         If Valida_Form() = True Then
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' The OK button carries DialogResult.OK, so a failed validation must reset it to None
-            ' or the dialog would close anyway.
             DialogResult = Windows.Forms.DialogResult.None
         End If
 

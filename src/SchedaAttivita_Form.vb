@@ -227,9 +227,8 @@ Public Class SchedaAttivita_Form
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' OK has DialogResult.OK in the designer, so without this reset the dialog would close
-            ' even when validation fails.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
 

@@ -107,9 +107,8 @@ Public Class SchedaAutorizzazione_Form
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' Setting DialogResult back to None keeps the dialog open, since the OK button closes
-            ' it with DialogResult.OK otherwise.
             DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

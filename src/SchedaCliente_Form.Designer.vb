@@ -90,7 +90,6 @@ Partial Class SchedaCliente_Form
         'OK
         '
         Me.OK.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK.Image = My.Resources.Resources.Ok
         Me.OK.Location = New System.Drawing.Point(76, 5)
         Me.OK.Name = "OK"

@@ -144,9 +144,8 @@ Public Class SchedaCliente_Form
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             Me.popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' OK has DialogResult.OK, so without resetting it to None the dialog would close even
-            ' when validation fails.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
 

@@ -171,7 +171,6 @@ Partial Class SchedaContatto_Form
         'OK
         '
         Me.OK.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK.Image = Global.Bellanor.My.Resources.Resources.Ok
         Me.OK.Location = New System.Drawing.Point(117, 5)
         Me.OK.Name = "OK"

@@ -216,10 +216,8 @@ Public Class SchedaContatto_Form
         If Valida_Form() Then ' Se la validaziane riesce, popola la riga, altrimenti annulla il click sul bottone 
             'Popola la Row con i dati della form
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' The OK button carries DialogResult.OK, so the dialog would close even after a failed
-            ' validation. Resetting it to None keeps the form open so the user can correct the
-            ' field.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

@@ -151,9 +151,8 @@ Public Class SchedaFesteStandard_Form
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' The OK button already carries DialogResult.OK, so resetting it keeps the dialog open
-            ' when validation fails.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

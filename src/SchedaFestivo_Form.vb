@@ -131,9 +131,8 @@ Public Class SchedaFestivo_Form
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' Clearing DialogResult keeps the dialog open, because the OK button's own
-            ' DialogResult would otherwise close it even when validation fails.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

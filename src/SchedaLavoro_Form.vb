@@ -150,9 +150,8 @@ Public Class SchedaLavoro_Form
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Me.Valida_Form Then
             Me.popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' OK carries DialogResult.OK, so without resetting it to None the dialog would close
-            ' despite the errors.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

@@ -244,7 +244,6 @@ Partial Class SchedaPresenza_Form
         'OK
         '
         Me.OK.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK.Image = My.Resources.Resources.Ok
         Me.OK.Location = New System.Drawing.Point(218, 5)
         Me.OK.Name = "OK"

@@ -242,9 +242,8 @@ Public Class SchedaPresenza_Form
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' OK carries DialogResult.OK, so resetting it to None keeps the dialog open after a
-            ' failed validation.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

@@ -78,7 +78,6 @@ Partial Class SchedaQualifica_Form
         'OK
         '
         Me.OK.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK.Image = Global.Bellanor.My.Resources.Resources.Ok
         Me.OK.Location = New System.Drawing.Point(124, 5)
         Me.OK.Name = "OK"

@@ -126,10 +126,9 @@ Public Class SchedaQualifica_Form
 
         If Valida_Form() Then
             popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
 
         Else
-            ' The OK button's DialogResult would otherwise close the dialog, so a failed
-            ' validation must reset it to keep the form open.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

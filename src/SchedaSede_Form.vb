@@ -139,9 +139,8 @@ Public Class SchedaSede_Form
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
             Call popola_Row()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
-            ' Setting DialogResult back to None stops the close that the OK button's DialogResult
-            ' would cause, so the user can correct the field.
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub

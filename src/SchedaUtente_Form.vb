@@ -351,6 +351,7 @@ Public Class SchedaUtente_Form
         If Valida_Form() = True Then
             popola_Utente()
             popola_Contatto()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
