@@ -440,7 +440,7 @@ Partial Public Class Main_Form
             Cod_Cliente_AreaClienteColumn.DisplayMember = "Nome_Cliente"
             Cod_Cliente_AreaClienteColumn.DataSource = objData.DbBellanorDataSet.Tab_Clienti
             AreeClienteDataGridView.DataSource = objData.AreeClienteBindingSource
-            UtentiSedeBindingNavigator.BindingSource = objData.AreeClienteBindingSource
+            AreeClienteBindingNavigator.BindingSource = objData.AreeClienteBindingSource
 
             Return True
         Catch e As Exception

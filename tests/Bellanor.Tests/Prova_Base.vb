@@ -20,7 +20,7 @@ Public MustInherit Class Prova_Base
         Bellanor.My.Settings.DBBellanorConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""" & Cartella & "\Database\DBBellanor.mdb"""
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Directory.Delete(Cartella, True)
     End Sub
 End Class

@@ -1,0 +1,95 @@
+Imports System.Reflection
+Imports Bellanor
+
+''' <summary>
+''' Drives the program as a user would: the main window is shown as the program shows it, and the
+''' modal dialogs it opens are answered by the test while they are on screen. A message box that
+''' nobody expects is closed and fails the test, so no run waits on one.
+''' </summary>
+Public MustInherit Class Programma
+    Inherits Prova_Base
+
+    Private ReadOnly Risposte As New List(Of Func(Of Form, Boolean))
+    Protected ReadOnly Messaggi As New List(Of String)
+    Private WithEvents Orologio As New Timer() With {.Interval = 50}
+
+    Protected Sub New()
+        Orologio.Start()
+    End Sub
+
+    ''' <summary>Answers the next dialog of type T with azione, once it is shown.</summary>
+    Protected Sub Rispondi(Of T As Form)(ByVal azione As Action(Of T))
+        Risposte.Add(Function(f)
+                         If TypeOf f IsNot T Then Return False
+                         azione(CType(f, T))
+                         Return True
+                     End Function)
+    End Sub
+
+    ''' <summary>Answers the next message box with the button given, and keeps its text.</summary>
+    Protected Sub Rispondi_Messaggio(ByVal risposta As DialogResult)
+        Risposte.Add(Function(f)
+                         If Not f.GetType().Name.Contains("MessageBox") Then Return False
+                         f.DialogResult = risposta
+                         Return True
+                     End Function)
+    End Sub
+
+    Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse Not f.Modal Then Continue For
+            Dim testo As String = String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text
+            If f.GetType().Name.Contains("MessageBox") Then Messaggi.Add(testo)
+            If Risposte.Count > 0 AndAlso Risposte(0)(f) Then
+                Risposte.RemoveAt(0)
+            ElseIf f.GetType().Name.Contains("MessageBox") Then
+                f.DialogResult = DialogResult.Cancel
+            End If
+            Return
+        Next
+    End Sub
+
+    ''' <summary>Starts the main window and logs in through the login dialog that it opens.</summary>
+    Protected Function Avvia(Optional ByVal username As String = "admin", Optional ByVal password As String = "admin") As Main_Form
+        Rispondi(Of Login_Form)(Sub(login)
+                                    login.UsernameTextBox.Text = username
+                                    login.PasswordTextBox.Text = password
+                                    login.OK.PerformClick()
+                                End Sub)
+        Dim frm As Main_Form = Bellanor.My.MyProject.Forms.Main_Form
+        frm.Show()
+        Attendi(Function() Risposte.Count = 0)
+        Return frm
+    End Function
+
+    ''' <summary>Lets the program run until the condition holds, or fails after a few seconds.</summary>
+    Protected Sub Attendi(ByVal condizione As Func(Of Boolean))
+        Dim limite As Date = Now.AddSeconds(20)
+        While Not condizione()
+            If Now > limite Then Throw New TimeoutException("La condizione attesa non si è verificata.")
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Calls a private member of the program, as its own event handlers do.</summary>
+    Protected Shared Function Invoca(ByVal obj As Object, ByVal nome As String, ByVal ParamArray argomenti() As Object) As Object
+        Dim metodo As MethodInfo = obj.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).First(Function(m) m.Name = nome AndAlso m.GetParameters().Length = argomenti.Length)
+        Return metodo.Invoke(obj, argomenti)
+    End Function
+
+    Protected Shared Function Campo(ByVal obj As Object, ByVal nome As String) As Object
+        Return obj.GetType().GetField(nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(obj)
+    End Function
+
+    Protected Shared Function Stato(ByVal frm As Main_Form) As String
+        Return frm.MessaggioToolStripStatusLabel.Text
+    End Function
+
+    Public Overrides Sub Dispose()
+        Orologio.Stop()
+        Bellanor.My.MyProject.Forms.Main_Form = Nothing
+        Assert.Empty(Messaggi.Where(Function(m) m.Contains("errore gestito")))
+        MyBase.Dispose()
+    End Sub
+End Class
