@@ -9,7 +9,7 @@ Imports Bellanor
 Public MustInherit Class Programma
     Inherits Prova_Base
 
-    Private ReadOnly Risposte As New List(Of Func(Of Form, Boolean))
+    Private ReadOnly Risposte As New List(Of (Accetta As Func(Of Form, Boolean), Esegui As Action(Of Form)))
     Protected ReadOnly Messaggi As New List(Of String)
     Private WithEvents Orologio As New Timer() With {.Interval = 50}
 
@@ -19,34 +19,40 @@ Public MustInherit Class Programma
 
     ''' <summary>Answers the next dialog of type T with azione, once it is shown.</summary>
     Protected Sub Rispondi(Of T As Form)(ByVal azione As Action(Of T))
-        Risposte.Add(Function(f)
-                         If TypeOf f IsNot T Then Return False
-                         azione(CType(f, T))
-                         Return True
-                     End Function)
+        Risposte.Add((Function(f) TypeOf f Is T, Sub(f) azione(CType(f, T))))
     End Sub
 
     ''' <summary>Answers the next message box with the button given, and keeps its text.</summary>
     Protected Sub Rispondi_Messaggio(ByVal risposta As DialogResult)
-        Risposte.Add(Function(f)
-                         If Not f.GetType().Name.Contains("MessageBox") Then Return False
-                         f.DialogResult = risposta
-                         Return True
-                     End Function)
+        Risposte.Add((Function(f) f.GetType().Name.Contains("MessageBox"), Sub(f) f.DialogResult = risposta))
     End Sub
 
     Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible OrElse Not f.Modal Then Continue For
-            Dim testo As String = String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text
-            If f.GetType().Name.Contains("MessageBox") Then Messaggi.Add(testo)
-            If Risposte.Count > 0 AndAlso Risposte(0)(f) Then
-                Risposte.RemoveAt(0)
-            ElseIf f.GetType().Name.Contains("MessageBox") Then
+        ' The dialog on top is the last modal form still on screen.
+        Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
+        If f Is Nothing Then Return
+        If TypeOf f.Tag Is Date Then
+            ' A dialog that its answer left open would wait for ever: it is closed and reported.
+            If Now > CDate(f.Tag).AddSeconds(5) Then
+                Messaggi.Add("Dialogo rimasto aperto: " & f.GetType().Name)
                 f.DialogResult = DialogResult.Cancel
             End If
             Return
+        End If
+        f.Tag = Now
+        Dim messaggio As Boolean = f.GetType().Name.Contains("MessageBox")
+        If messaggio Then Messaggi.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text)
+        For n As Integer = 0 To Risposte.Count - 1
+            Dim risposta = Risposte(n)
+            If risposta.Accetta(f) Then
+                Risposte.RemoveAt(n)
+                ' The answer runs from the dialog's own message loop, so that the dialogs it opens
+                ' are answered in turn.
+                f.BeginInvoke(risposta.Esegui, f)
+                Return
+            End If
         Next
+        If messaggio Then f.DialogResult = DialogResult.Cancel
     End Sub
 
     ''' <summary>Starts the main window and logs in through the login dialog that it opens.</summary>
@@ -89,7 +95,7 @@ Public MustInherit Class Programma
     Public Overrides Sub Dispose()
         Orologio.Stop()
         Bellanor.My.MyProject.Forms.Main_Form = Nothing
-        Assert.Empty(Messaggi.Where(Function(m) m.Contains("errore gestito")))
+        Assert.Empty(Messaggi.Where(Function(m) m.Contains("errore gestito") OrElse m.StartsWith("Dialogo rimasto aperto")))
         MyBase.Dispose()
     End Sub
 End Class
