@@ -48,7 +48,14 @@ Public MustInherit Class Programma
                 Risposte.RemoveAt(n)
                 ' The answer runs from the dialog's own message loop, so that the dialogs it opens
                 ' are answered in turn.
-                f.BeginInvoke(risposta.Esegui, f)
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 risposta.Esegui(f)
+                                             Catch ex As Exception
+                                                 Messaggi.Add("Risposta fallita: " & ex.ToString())
+                                                 If f.Visible Then f.DialogResult = DialogResult.Cancel
+                                             End Try
+                                         End Sub))
                 Return
             End If
         Next
@@ -95,7 +102,7 @@ Public MustInherit Class Programma
     Public Overrides Sub Dispose()
         Orologio.Stop()
         Bellanor.My.MyProject.Forms.Main_Form = Nothing
-        Assert.Empty(Messaggi.Where(Function(m) m.Contains("errore gestito") OrElse m.StartsWith("Dialogo rimasto aperto")))
+        Assert.Empty(Messaggi.Where(Function(m) m.Contains("errore gestito") OrElse m.StartsWith("Dialogo rimasto aperto") OrElse m.StartsWith("Risposta fallita")))
         MyBase.Dispose()
     End Sub
 End Class
