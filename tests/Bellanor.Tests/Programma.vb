@@ -41,7 +41,7 @@ Public MustInherit Class Programma
         End If
         f.Tag = Now
         Dim messaggio As Boolean = f.GetType().Name.Contains("MessageBox")
-        If messaggio Then Messaggi.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text)
+        If messaggio Then Messaggi.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(f)))
         For n As Integer = 0 To Risposte.Count - 1
             Dim risposta = Risposte(n)
             If risposta.Accetta(f) Then
