@@ -50,7 +50,7 @@ Partial Public Class Main_Form
             For i As Integer = Lavori_PresenzeDataGridView.RowCount - 1 To 0 Step -1
                 ' The new-row placeholder cannot be removed, so it is skipped.
                 If Not Lavori_PresenzeDataGridView.Rows(i).IsNewRow Then
-                    Lavori_PresenzeDataGridView.Rows.RemoveAt(i)
+                    Lavori_PresenzeDataGridView.Rows(i).DataBoundItem.Delete()
                 End If
             Next
 

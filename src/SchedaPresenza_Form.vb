@@ -419,7 +419,7 @@ Public Class SchedaPresenza_Form
         Try
             Dim Row_Index As Integer
             For Row_Index = Me.Lavori_PresenzeDataGridView.RowCount - 1 To 0 Step -1
-                Me.Lavori_PresenzeDataGridView.Rows.RemoveAt(Row_Index)
+                Me.Lavori_PresenzeDataGridView.Rows(Row_Index).DataBoundItem.Delete()
             Next
             objData.Save_Tab_Lavori()
         Catch ex As Exception

@@ -223,7 +223,7 @@ Public Class SchedaPresenzeUtente_Form
 
             ' Rows are removed from the end so the indices still to visit do not shift.
             For i As Integer = Lavori_PresenzeDataGridView.RowCount - 1 To 0 Step -1
-                Lavori_PresenzeDataGridView.Rows.RemoveAt(i)
+                Lavori_PresenzeDataGridView.Rows(i).DataBoundItem.Delete()
             Next
             objData.Save_Tab_Lavori()
         Catch ex As Exception
