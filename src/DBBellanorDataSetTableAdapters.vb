@@ -46,7 +46,7 @@ Namespace DBBellanorDataSetTableAdapters
 
         ''' <summary>
         ''' Insert, update and delete commands over the table's columns, the key as the WHERE
-        ''' clause. An insert reads back the autoincrement key that the database gave the row.
+        ''' clause.
         ''' </summary>
         Private Function Crea_Adapter(ByVal table As DataTable) As OleDbDataAdapter
             Dim conn As New OleDbConnection(My.Settings.DBBellanorConnectionString)
@@ -58,12 +58,9 @@ Namespace DBBellanorDataSetTableAdapters
 
             Dim insert As OleDbCommand = Crea_Comando(conn, "INSERT INTO " & nome & " (" & String.Join(", ", dati.Select(Function(c) c.ColumnName)) & ") VALUES (" & String.Join(", ", dati.Select(Function(c) "?")) & ")")
             Aggiungi_Parametri(insert, dati, DataRowVersion.Current)
-            Dim contatore As DataColumn = table.Columns.Cast(Of DataColumn)().FirstOrDefault(Function(c) c.AutoIncrement)
-            If contatore IsNot Nothing Then
-                insert.CommandText &= "; SELECT last_insert_rowid() AS " & contatore.ColumnName
-                insert.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
-            End If
             adapter.InsertCommand = insert
+            Dim contatore As DataColumn = table.Columns.Cast(Of DataColumn)().FirstOrDefault(Function(c) c.AutoIncrement)
+            If contatore IsNot Nothing Then AddHandler adapter.RowUpdated, Sub(sender, e) Leggi_Contatore(e, contatore, conn)
 
             Dim update As OleDbCommand = Crea_Comando(conn, "UPDATE " & nome & " SET " & String.Join(", ", dati.Select(Function(c) c.ColumnName & " = ?")) & dove)
             Aggiungi_Parametri(update, dati, DataRowVersion.Current)
@@ -75,6 +72,18 @@ Namespace DBBellanorDataSetTableAdapters
             adapter.DeleteCommand = delete
             Return adapter
         End Function
+
+        ''' <summary>
+        ''' After an insert the row takes the key that the database gave it. A row added in memory
+        ''' that already holds that key moves on to a free one, since it has no key of its own yet.
+        ''' </summary>
+        Private Shared Sub Leggi_Contatore(ByVal e As Common.RowUpdatedEventArgs, ByVal contatore As DataColumn, ByVal conn As OleDbConnection)
+            If e.StatementType <> StatementType.Insert OrElse e.Status <> UpdateStatus.Continue Then Exit Sub
+            Dim nuovo As Integer = CInt(New OleDbCommand() With {.Connection = conn, .CommandText = "SELECT last_insert_rowid()"}.ExecuteScalar())
+            Dim occupato As DataRow = contatore.Table.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) r IsNot e.Row AndAlso r.RowState <> DataRowState.Deleted AndAlso nuovo.Equals(r(contatore)))
+            If occupato IsNot Nothing Then occupato(contatore) = contatore.Table.Compute("MAX(" & contatore.ColumnName & ")", "") + 1
+            e.Row(contatore) = nuovo
+        End Sub
 
         Public Function Update(ByVal row As DataRow) As Integer
             Return Crea_Adapter(row.Table).Update(New DataRow() {row})

@@ -155,6 +155,12 @@ Namespace Global.System.Data.OleDb
             SelectCommand = New OleDbCommand() With {.CommandText = selectCommandText, .Connection = selectConnection}
         End Sub
 
+        Public Event RowUpdated As EventHandler(Of RowUpdatedEventArgs)
+
+        Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
+            RaiseEvent RowUpdated(Me, value)
+        End Sub
+
         Public Shadows Property SelectCommand As OleDbCommand
             Get
                 Return CType(MyBase.SelectCommand, OleDbCommand)

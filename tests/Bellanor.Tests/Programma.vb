@@ -11,6 +11,7 @@ Public MustInherit Class Programma
 
     Private ReadOnly Risposte As New List(Of (Accetta As Func(Of Form, Boolean), Esegui As Action(Of Form)))
     Protected ReadOnly Messaggi As New List(Of String)
+    Private ReadOnly Aperti As New Dictionary(Of Form, Date)
     Private WithEvents Orologio As New Timer() With {.Interval = 50}
 
     Protected Sub New()
@@ -30,16 +31,19 @@ Public MustInherit Class Programma
     Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
         ' The dialog on top is the last modal form still on screen.
         Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
+        For Each chiuso As Form In Aperti.Keys.Where(Function(x) Not x.Visible).ToList()
+            Aperti.Remove(chiuso)
+        Next
         If f Is Nothing Then Return
-        If TypeOf f.Tag Is Date Then
+        If Aperti.ContainsKey(f) Then
             ' A dialog that its answer left open would wait for ever: it is closed and reported.
-            If Now > CDate(f.Tag).AddSeconds(5) Then
+            If Now > Aperti(f).AddSeconds(5) Then
                 Messaggi.Add("Dialogo rimasto aperto: " & f.GetType().Name)
                 f.DialogResult = DialogResult.Cancel
             End If
             Return
         End If
-        f.Tag = Now
+        Aperti(f) = Now
         Dim messaggio As Boolean = f.GetType().Name.Contains("MessageBox")
         If messaggio Then Messaggi.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(f)))
         For n As Integer = 0 To Risposte.Count - 1
@@ -51,6 +55,7 @@ Public MustInherit Class Programma
                 f.BeginInvoke(New Action(Sub()
                                              Try
                                                  risposta.Esegui(f)
+                                                 Aperti.Remove(f)
                                              Catch ex As Exception
                                                  Messaggi.Add("Risposta fallita: " & ex.ToString())
                                                  If f.Visible Then f.DialogResult = DialogResult.Cancel
