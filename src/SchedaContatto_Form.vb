@@ -278,8 +278,8 @@ Public Class SchedaContatto_Form
         Dim _To As String
         sogg = "Oggetto Bellanor da" & objData.Get_Row_Utenti(objData.User_ID).Nome_Utente
         _To = "sviluppo@contatti.example"
-        ' Opening a mailto: URI through the shell launches the system's default mail client.
-        System.Diagnostics.Process.Start("mailto:" & Me.Email_ContattoTextBox.Text & "?subject=Richiesta Informazioni da Bellanor &body=" & sogg & "&mailfrom=" & _To)
+        ' xdg-open hands the mailto: URI to the desktop, which opens the default mail client.
+        System.Diagnostics.Process.Start("xdg-open", Chr(34) & "mailto:" & Me.Email_ContattoTextBox.Text & "?subject=Richiesta Informazioni da Bellanor &body=" & sogg & "&mailfrom=" & _To & Chr(34))
     End Sub
 #End Region
 End Class

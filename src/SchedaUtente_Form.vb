@@ -408,9 +408,9 @@ Public Class SchedaUtente_Form
         Dim Soggetto As String = "Oggetto Bellanor da" & objData.Get_Row_Utenti(objData.User_ID).Nome_Utente
         Dim Mitt As String = "sviluppo@azienda.example"
 
-        Process.Start("mailto:" & EmailTextBox.Text _
+        Process.Start("xdg-open", Chr(34) & "mailto:" & EmailTextBox.Text _
         & "?subject=Richiesta Informazioni da Bellanor &body=" _
-        & Soggetto & "&mailfrom=" & Mitt)
+        & Soggetto & "&mailfrom=" & Mitt & Chr(34))
     End Sub
 
 End Class

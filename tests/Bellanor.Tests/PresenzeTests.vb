@@ -3,17 +3,6 @@ Imports Bellanor
 Public Class PresenzeTests
     Inherits Programma
 
-    ''' <summary>An activity to record work on, entered as SchedaAttivita_Form would.</summary>
-    Private Sub Nuova_Attivita(ByVal nome As String)
-        Dim dati As New Data_Class()
-        dati.Load_DataSet("ATT1")
-        Dim riga = dati.New_Row_Attivita()
-        riga.Nome_Attivita = nome
-        riga.Data_Attivita = Now.Date
-        riga.Stato_Attivita = "In Corso"
-        Assert.True(dati.Add_Row_Attivita(riga))
-    End Sub
-
     <Fact>
     Public Sub Timbra_records_today_with_its_work_and_the_month_totals()
         Nuova_Attivita("Sviluppo gestionale")

@@ -28,6 +28,15 @@ Public MustInherit Class Programma
         Risposte.Add((Function(f) f.GetType().Name.Contains("MessageBox"), Sub(f) f.DialogResult = risposta))
     End Sub
 
+    ''' <summary>Answers the next file dialog with the file its component already names, as Open does.</summary>
+    Protected Sub Rispondi_File()
+        Rispondi(Of Form)(Sub(dialogo) Controlli(dialogo).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick())
+    End Sub
+
+    Private Shared Function Controlli(ByVal padre As Control) As IEnumerable(Of Control)
+        Return padre.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controlli(c))).ToList()
+    End Function
+
     Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
         ' The dialog on top is the last modal form still on screen.
         Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
@@ -89,6 +98,20 @@ Public MustInherit Class Programma
             Threading.Thread.Sleep(10)
         End While
     End Sub
+
+    ''' <summary>
+    ''' The desktop that opens files and links: an xdg-open first on the PATH that writes what it
+    ''' is handed to the file returned.
+    ''' </summary>
+    Protected Function Desktop() As String
+        Dim cartella As String = IO.Path.Combine(Me.Cartella, "desktop")
+        IO.Directory.CreateDirectory(cartella)
+        Dim registro As String = IO.Path.Combine(cartella, "aperti.txt")
+        IO.File.WriteAllText(IO.Path.Combine(cartella, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & registro & "'" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(cartella, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", cartella & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return registro
+    End Function
 
     ''' <summary>Calls a private member of the program, as its own event handlers do.</summary>
     Protected Shared Function Invoca(ByVal obj As Object, ByVal nome As String, ByVal ParamArray argomenti() As Object) As Object

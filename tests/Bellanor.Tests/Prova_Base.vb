@@ -15,6 +15,7 @@ Public MustInherit Class Prova_Base
         Bellanor.My.MyApplication.Imposta_Cultura()
         Cartella = Path.Combine(Path.GetTempPath(), "bellanor-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Cartella, "Database"))
+        Directory.CreateDirectory(Path.Combine(Cartella, "File"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "DBBellanor.mdb"), Path.Combine(Cartella, "Database", "DBBellanor.mdb"))
         Bellanor.My.Settings.ApplicationDirectory = Cartella
         Bellanor.My.Settings.DBBellanorConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""" & Cartella & "\Database\DBBellanor.mdb"""

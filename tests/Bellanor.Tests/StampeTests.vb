@@ -12,34 +12,8 @@ Public Class StampeTests
     ''' more than a page of it.
     ''' </summary>
     Public Sub New()
-        Dim dati As New Data_Class()
-        dati.Load_DataSet("")
-        Dim cliente = dati.New_Row_Clienti()
-        cliente.Sigla_Cliente = "ACME" : cliente.Nome_Cliente = "Acme S.p.A."
-        dati.Add_Row_Clienti(cliente)
-        Dim area = dati.New_Row_Aree()
-        area.Sigla_Area = "WEB" : area.Nome_Area = "Sito web" : area.Cod_Cliente = cliente.ID_Cliente
-        dati.Add_Row_Aree(area)
-        Dim attivita = dati.New_Row_Attivita()
-        attivita.Nome_Attivita = "Nuovo portale" : attivita.Data_Attivita = Now.Date : attivita.Cod_Area = area.ID_Area
-        attivita.Stato_Attivita = "In Corso" : attivita.Accetta_Attivita = True : attivita.Ngg_Stimati_Attivita = 30
-        attivita.Descrizione_Attivita = String.Join(" ", Enumerable.Repeat("Analisi, sviluppo e collaudo del portale del cliente.", 40))
-        dati.Add_Row_Attivita(attivita)
-        ID_Attivita = attivita.ID_Attivita
-        Dim utente = dati.New_Row_Utenti()
-        utente.Username_Utente = "lbianchi" : utente.Password_Utente = "x" : utente.Nome_Utente = "Luca" : utente.Cognome_Utente = "Bianchi"
-        utente.Matricola_Utente = 2 : utente.Cod_Sede_Utente = 1 : utente.Cod_Qualifica_Utente = 1 : utente.Cod_Autorizzazione_Utente = 2
-        utente.Ore_Lavorative_Utente = CDate("8.00")
-        dati.Add_Row_Utenti(utente)
-        For Each id As Integer In {1, utente.ID_Utente}
-            For giorno As Integer = 1 To 30
-                Dim lavoro = dati.New_Row_Lavori()
-                lavoro.Cod_Utente = id : lavoro.Cod_Attivita = ID_Attivita : lavoro.Data_Lavoro = New Date(2026, 11, giorno)
-                lavoro.Nome_Lavoro = "Lavoro " & giorno : lavoro.Descrizione_Lavoro = "Sviluppo" : lavoro.Tempo_Lavoro = CDate("1.30")
-                dati.Add_Row_Lavori(lavoro)
-            Next
-        Next
-        dati.Save_Tab_Lavori()
+        ID_Attivita = Nuova_Attivita("Nuovo portale", Nuova_Area("WEB", "ACME"), descrizione:=String.Join(" ", Enumerable.Repeat("Analisi, sviluppo e collaudo del portale del cliente.", 40)))
+        Nuovi_Lavori(ID_Attivita, 30, "1.30", 1, Nuovo_Utente("lbianchi", "Luca", "Bianchi"))
     End Sub
 
     ''' <summary>Prints the document as the preview does and returns its pages as PNG images.</summary>
