@@ -99,7 +99,6 @@ Public Class SchedaAttivitaUtente_Form
             MsgBox("Non è presente nessuna attività su cui l'utente ha lavorato.", vbInformation, "Bellanor")
             Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
             Me.Close()
-            Me.Dispose()
         End If
 
 
