@@ -1,0 +1,120 @@
+Imports Bellanor
+
+Public Class AmministrazioneTests
+    Inherits Programma
+
+    ''' <summary>
+    ''' Nuovo (refused first with its fields empty), Modifica, Elimina, Salva and Aggiorna of one
+    ''' administration tab, through its sheet T; compila fills the sheet with a name.
+    ''' </summary>
+    Private Sub Gestisci(Of T As Form)(ByVal frm As Main_Form, ByVal scheda As TabPage, ByVal griglia As DataGridView, ByVal colonna As String, ByVal compila As Action(Of T, String), ByVal pulsanti() As ToolStripButton, Optional ByVal esito() As String = Nothing)
+        If esito Is Nothing Then esito = {"inserit", "modificat", "eliminat", "Salvataggio completato.", "Aggiornamento completato."}
+        frm.GestioneTabControl.SelectedTab = scheda
+        Dim nomi As Func(Of String()) = Function() griglia.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(colonna).Value)).ToArray()
+        Dim rifiuto As String = ""
+        Rispondi(Of T)(Sub(s)
+                           s.Controls.Find("OK", True)(0).Select()
+                           CType(s.Controls.Find("OK", True)(0), Button).PerformClick()
+                           rifiuto = Messaggi.LastOrDefault()
+                           compila(s, "PROVA")
+                       End Sub)
+        Rispondi_Messaggio(DialogResult.OK)
+        pulsanti(0).PerformClick()
+        Assert.Contains("non ", rifiuto)
+        Assert.Contains(esito(0), Stato(frm))
+        Assert.Contains("PROVA", nomi())
+
+        griglia.CurrentCell = griglia.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(colonna).Value) = "PROVA").Cells(colonna)
+        Rispondi(Of T)(Sub(s) compila(s, "PROVA DUE"))
+        pulsanti(1).PerformClick()
+        Assert.Contains(esito(1), Stato(frm))
+        Assert.Contains("PROVA DUE", nomi())
+
+        griglia.CurrentCell = griglia.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(colonna).Value) = "PROVA DUE").Cells(colonna)
+        Rispondi_Messaggio(DialogResult.Yes)
+        pulsanti(2).PerformClick()
+        Assert.Contains(esito(2), Stato(frm))
+        Assert.DoesNotContain("PROVA DUE", nomi())
+        pulsanti(3).PerformClick()
+        Assert.Contains(esito(3), Stato(frm))
+        pulsanti(4).PerformClick()
+        Assert.Contains(esito(4), Stato(frm))
+    End Sub
+
+    <Fact>
+    Public Sub Clienti_with_the_areas_of_the_client_below()
+        Dim frm As Main_Form = Avvia()
+        Gestisci(Of SchedaCliente_Form)(frm, frm.CLI_TabPage, frm.ClientiDataGridView, "Nome_ClienteColumn",
+            Sub(s, nome)
+                s.Sigla_ClienteTextBox.Text = nome.Replace(" ", "")
+                s.Nome_ClienteTextBox.Text = nome
+                s.OK.PerformClick()
+            End Sub,
+            {frm.Nuovo_ClienteToolStripButton, frm.Modifica_ClienteToolStripButton, frm.Elimina_ClienteToolStripButton, frm.Salva_ClienteToolStripButton, frm.Aggiorna_ClienteToolStripButton})
+
+        Nuova_Area("WEB", "ACME")
+        frm.Aggiorna_ClienteToolStripButton.PerformClick()
+        Assert.Equal("  Aree di sviluppo per cliente: ACME", frm.AreeClienteToolStripLabel.Text)
+        Assert.Equal(1, frm.AreeClienteDataGridView.RowCount)
+        Assert.Same(frm.AreeClienteDataGridView.DataSource, frm.AreeClienteBindingNavigator.BindingSource)
+        Dim chiuso As Integer = frm.Scheda_ClientiSplitContainer.SplitterDistance
+        frm.Resize_Aree_ClienteToolStripButton.PerformClick()
+        Assert.NotEqual(chiuso, frm.Scheda_ClientiSplitContainer.SplitterDistance)
+    End Sub
+
+    <Fact>
+    Public Sub Aree_of_a_client()
+        Nuova_Area("WEB", "ACME")
+        Dim frm As Main_Form = Avvia()
+        Gestisci(Of SchedaArea_Form)(frm, frm.ARE_TabPage, frm.AreeDataGridView, "Nome_AreaColumn",
+            Sub(s, nome)
+                s.Cod_ClienteComboBox.SelectedIndex = 0
+                s.Sigla_AreaTextBox.Text = nome.Replace(" ", "")
+                s.Nome_AreaTextBox.Text = nome
+                s.OK.PerformClick()
+            End Sub,
+            {frm.Nuovo_AreaToolStripButton, frm.Modifica_AreaToolStripButton, frm.Elimina_AreaToolStripButton, frm.Salva_AreaToolStripButton, frm.Aggiorna_AreaToolStripButton},
+            {"Pronto", "Pronto", "Pronto", "Pronto", "Pronto"})
+    End Sub
+
+    <Fact>
+    Public Sub Sedi_with_their_province_and_the_users_of_the_site_below()
+        Dim frm As Main_Form = Avvia()
+        Gestisci(Of SchedaSede_Form)(frm, frm.SED_TabPage, frm.SediDataGridView, "Nome_SedeColumn",
+            Sub(s, nome)
+                s.Nome_SedeTextBox.Text = nome
+                s.Indirizzo_SedeTextBox.Text = "Via Po 1"
+                s.Comune_SedeTextBox.Text = "Milano"
+                s.Sigla_Provincia_SedeComboBox.SelectedValue = "MI"
+                s.OK.PerformClick()
+            End Sub,
+            {frm.Nuovo_SedeToolStripButton, frm.Modifica_SedeToolStripButton, frm.Elimina_SedeToolStripButton, frm.Salva_SedeToolStripButton, frm.Aggiorna_SedeToolStripButton})
+
+        frm.SediDataGridView.CurrentCell = frm.SediDataGridView.Rows(0).Cells("Nome_SedeColumn")
+        Assert.Equal("  Utenti per sede: Sede di Torino", frm.UtentiSedeToolStripLabel.Text)
+        Assert.Equal(1, frm.UtentiSedeDataGridView.RowCount)
+        Assert.Same(frm.UtentiSedeDataGridView.DataSource, frm.UtentiSedeBindingNavigator.BindingSource)
+    End Sub
+
+    <Fact>
+    Public Sub Autorizzazioni()
+        Dim frm As Main_Form = Avvia()
+        Gestisci(Of SchedaAutorizzazione_Form)(frm, frm.AUT_TabPage, frm.AutorizzazioniDataGridView, "Nome_AutorizzazioneColumn",
+            Sub(s, nome)
+                s.Nome_AutorizzazioneTextBox.Text = nome
+                s.OK.PerformClick()
+            End Sub,
+            {frm.Nuovo_AutorizzazioneToolStripButton, frm.Modifica_AutorizzazioneToolStripButton, frm.Elimina_AutorizzazioneToolStripButton, frm.Salva_AutorizzazioneToolStripButton, frm.Aggiorna_AutorizzazioneToolStripButton})
+    End Sub
+
+    <Fact>
+    Public Sub Qualifiche()
+        Dim frm As Main_Form = Avvia()
+        Gestisci(Of SchedaQualifica_Form)(frm, frm.QUA_TabPage, frm.QualificheDataGridView, "Nome_QualificaColumn",
+            Sub(s, nome)
+                s.Nome_QualificaTextBox.Text = nome
+                s.OK.PerformClick()
+            End Sub,
+            {frm.Nuovo_QualificaToolStripButton, frm.Modifica_QualificaToolStripButton, frm.Elimina_QualificaToolStripButton, frm.Salva_QualificaToolStripButton, frm.Aggiorna_QualificaToolStripButton})
+    End Sub
+End Class
