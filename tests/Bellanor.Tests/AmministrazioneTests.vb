@@ -117,4 +117,61 @@ Public Class AmministrazioneTests
             End Sub,
             {frm.Nuovo_QualificaToolStripButton, frm.Modifica_QualificaToolStripButton, frm.Elimina_QualificaToolStripButton, frm.Salva_QualificaToolStripButton, frm.Aggiorna_QualificaToolStripButton})
     End Sub
+    <Fact>
+    Public Sub Festivi_of_a_site_and_year_with_the_standard_holidays_and_the_patron_day()
+        Dim frm As Main_Form = Avvia()
+        frm.GestioneTabControl.SelectedTab = frm.FES_TabPage
+        frm.SedeComboBox.SelectedValue = 1
+        frm.Anno_PeriodoNumericUpDown.Value = 2027
+        Dim nomi As Func(Of String()) = Function() frm.FestiviDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Nome_FestivoColumn").Value)).ToArray()
+
+        Rispondi(Of SchedaFestivo_Form)(Sub(scheda)
+                                            scheda.Data_FestivoDateTimePicker.Value = New Date(2027, 8, 16)
+                                            scheda.Nome_FestivoTextBox.Text = "Chiusura estiva"
+                                            scheda.OK.PerformClick()
+                                        End Sub)
+        frm.Nuovo_FestivoToolStripButton.PerformClick()
+        Assert.Equal("Nuovo Festivo inserito.", Stato(frm))
+
+        Dim standard As Integer
+        Rispondi(Of SchedaFesteStandard_Form)(Sub(scheda)
+                                                  standard = scheda.FestiviDataGridView.RowCount
+                                                  scheda.OK.PerformClick()
+                                              End Sub)
+        frm.Nuovo_Festivo_StandardToolStripButton.PerformClick()
+        ' Ten national holidays and the patron day of Turin, the province of the site.
+        Assert.Equal(11, standard)
+        Assert.Equal(12, frm.FestiviDataGridView.RowCount)
+        Assert.Contains("Patrono di Torino", nomi())
+        Dim dati As New Data_Class()
+        dati.Load_DataSet("FES1")
+        Assert.Equal("Patrono di Torino", dati.Get_Row_Festivi(New Date(2027, 6, 24), 1).Nome_Festivo)
+
+        ' A second time, every holiday is already there and is listed instead.
+        Rispondi(Of SchedaFesteStandard_Form)(Sub(scheda) scheda.OK.PerformClick())
+        Rispondi_Messaggio(DialogResult.OK)
+        frm.Nuovo_Festivo_StandardToolStripButton.PerformClick()
+        Assert.Contains(Messaggi, Function(m) m.Contains("Impossibile inserire le seguenti festività") AndAlso m.Contains("25/12/2027 - Natale"))
+        Assert.Equal(12, frm.FestiviDataGridView.RowCount)
+
+        frm.FestiviDataGridView.CurrentCell = frm.FestiviDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Nome_FestivoColumn").Value) = "Chiusura estiva").Cells("Nome_FestivoColumn")
+        Rispondi(Of SchedaFestivo_Form)(Sub(scheda)
+                                            scheda.Nome_FestivoTextBox.Text = "Ferie collettive"
+                                            scheda.OK.PerformClick()
+                                        End Sub)
+        frm.Modifica_FestivoToolStripButton.PerformClick()
+        Assert.Equal("Festivo modificato.", Stato(frm))
+        Assert.Contains("Ferie collettive", nomi())
+        Rispondi_Messaggio(DialogResult.Yes)
+        frm.Elimina_FestivoToolStripButton.PerformClick()
+        Assert.Equal("Festivo eliminato.", Stato(frm))
+        Assert.DoesNotContain("Ferie collettive", nomi())
+        frm.Salva_FestivoToolStripButton.PerformClick()
+        Assert.Equal("Salvataggio completato.", Stato(frm))
+        frm.Anno_PeriodoNumericUpDown.Value = 2026
+        Assert.Empty(nomi())
+        frm.Aggiorna_FestivoToolStripButton.PerformClick()
+        Assert.Equal("Aggiornamento completato.", Stato(frm))
+    End Sub
+
 End Class

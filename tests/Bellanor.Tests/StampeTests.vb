@@ -50,7 +50,10 @@ Public Class StampeTests
     Public Sub The_REP_report_prints_the_analytic_and_the_synthetic_form()
         Dim frm As Main_Form = Avvia()
         frm.GestioneTabControl.SelectedTab = frm.REP_TabPage
-        frm.Cod_AttivitaReportComboBox.SelectedValue = ID_Attivita
+        ' The activity is chosen with SelezionaAttivita_Form.
+        Rispondi(Of SelezionaAttivita_Form)(Sub(selezione) selezione.OK.PerformClick())
+        frm.SelezionaAttivita_Button.PerformClick()
+        Assert.Equal(ID_Attivita, frm.Cod_AttivitaReportComboBox.SelectedValue)
         Rispondi(Of PrintPreviewDialog)(Sub(anteprima) anteprima.Close())
         frm.Report_AttivitaButton.PerformClick()
         Dim analitico As Integer = Pagine(frm).Count
@@ -60,6 +63,13 @@ Public Class StampeTests
         Rispondi(Of PrintPreviewDialog)(Sub(anteprima) anteprima.Close())
         frm.Report_AttivitaButton.PerformClick()
         Stampa_Due_Volte(frm, Function(n) n < analitico)
+
+        ' Stampa Report prints what Mostra Report showed.
+        Dim sintetico As Integer = Pagine(frm).Count
+        Dim stampa As New PreviewPrintController()
+        frm.PrintDocument.PrintController = stampa
+        frm.Button1.PerformClick()
+        Assert.Equal(sintetico, stampa.GetPreviewPageInfo().Length)
     End Sub
 
     <Fact>
