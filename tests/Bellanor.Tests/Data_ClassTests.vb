@@ -1,7 +1,7 @@
 Imports Bellanor
 
 Public Class Data_ClassTests
-    Inherits Prova_Base
+    Inherits Programma
 
     <Fact>
     Public Sub Load_DataSet_fills_the_tables_of_a_code_from_the_file()
@@ -36,4 +36,45 @@ Public Class Data_ClassTests
         riletto.Load_DataSet("CLI1")
         Assert.Null(riletto.Get_Row_Clienti(id))
     End Sub
+    <Fact>
+    Public Sub The_month_fill_of_attendance_returns_only_that_users_month_in_day_order()
+        Dim dati As New Data_Class()
+        dati.Load_DataSet("PRE3")
+        Assert.True(dati.Nuovo_Anno_Presenze(1, 2024))
+        Assert.True(dati.Nuovo_Anno_Presenze(2, 2024))
+        Dim mese As New Data_Class() With {.User_ID = 2, .Month_Presenze = 2, .Year_Presenze = 2024}
+        Assert.True(mese.Load_DataSet("PRE2"))
+        Dim giorni = mese.DbBellanorDataSet.Tab_Presenze.Cast(Of DBBellanorDataSet.Tab_PresenzeRow)().ToList()
+        Assert.Equal(29, giorni.Count)
+        Assert.All(giorni, Sub(g) Assert.Equal(2, g.Cod_Utente))
+        Assert.Equal(Enumerable.Range(1, 29), giorni.Select(Function(g) g.Data_Presenza.Day))
+    End Sub
+
+    <Fact>
+    Public Sub Work_entries_added_in_memory_are_saved_together_each_with_the_key_of_the_database()
+        Dim dati As New Data_Class()
+        dati.Load_DataSet("LAV1")
+        Dim Nuovo As Func(Of String, DBBellanorDataSet.Tab_LavoriRow) = Function(nome)
+                                                                          Dim r = dati.New_Row_Lavori()
+                                                                          r.Nome_Lavoro = nome : r.Cod_Utente = 1 : r.Cod_Attivita = 1
+                                                                          r.Data_Lavoro = Now.Date : r.Tempo_Lavoro = CDate("1.00")
+                                                                          dati.Add_Row_Lavori(r)
+                                                                          Return r
+                                                                      End Function
+        ' The database has handed out keys 1 and 2 and entry 2 is gone: the next keys it gives are
+        ' 3 and 4, while the table in memory numbers its new rows from 2.
+        Nuovo("Prova")
+        Dim secondo = Nuovo("Prova")
+        Assert.True(dati.Save_Tab_Lavori())
+        Assert.True(dati.Delete_Row_Lavori(secondo))
+        Assert.True(dati.Save_Tab_Lavori())
+        dati = New Data_Class()
+        dati.Load_DataSet("LAV1")
+        Dim nuovi = {Nuovo("Analisi"), Nuovo("Sviluppo")}
+        Assert.True(dati.Save_Tab_Lavori())
+        Assert.Equal({3, 4}, nuovi.Select(Function(r) r.ID_Lavoro))
+        dati.Load_DataSet("LAV1")
+        Assert.Equal("Sviluppo", dati.Get_Row_Lavori(4).Nome_Lavoro)
+    End Sub
+
 End Class
