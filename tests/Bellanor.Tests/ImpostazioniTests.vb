@@ -20,11 +20,7 @@ Public Class ImpostazioniTests
         Assert.False(frm.GestioneTabControl.Visible)
         ' The next login reads the users of the database in the folder chosen.
         File.Delete(Path.Combine(Cartella, "Database", "DBBellanor.mdb"))
-        Rispondi(Of Login_Form)(Sub(login)
-                                    login.UsernameTextBox.Text = "admin"
-                                    login.PasswordTextBox.Text = "admin"
-                                    login.OK.PerformClick()
-                                End Sub)
+        Rispondi_Login("admin", "admin")
         frm.LoginToolStripMenuItem.PerformClick()
         Assert.Equal("Amministratore connesso al sistema.", Stato(frm))
     End Sub

@@ -3,26 +3,34 @@ Imports Bellanor
 Public Class PresenzeTests
     Inherits Programma
 
-    <Fact>
-    Public Sub Timbra_records_today_with_its_work_and_the_month_totals()
-        Nuova_Attivita("Sviluppo gestionale")
-        Dim frm As Main_Form = Avvia()
+    ''' <summary>
+    ''' Answers the attendance sheet with the times given (empty ones left empty) and one work
+    ''' entry of the time given on the first activity, chosen with SelezionaAttivita_Form.
+    ''' </summary>
+    Private Sub Rispondi_Giorno(ByVal orari() As String, ByVal lavoro As String, ByVal tempo As String)
         Rispondi(Of SchedaPresenza_Form)(Sub(scheda)
-                                             scheda.Entrata_MattinaTextBox.Text = "8.30"
-                                             scheda.Uscita_MattinaTextBox.Text = "12.30"
-                                             scheda.Entrata_PomeriggioTextBox.Text = "13.30"
-                                             scheda.Uscita_PomeriggioTextBox.Text = "18.00"
+                                             Dim campi() As TextBox = {scheda.Entrata_MattinaTextBox, scheda.Uscita_MattinaTextBox, scheda.Entrata_PomeriggioTextBox, scheda.Uscita_PomeriggioTextBox}
+                                             For n As Integer = 0 To 3
+                                                 campi(n).Text = orari(n)
+                                             Next
                                              Invoca(scheda, "Imposta_Totali")
                                              scheda.Nuovo_Lavoro_PresenzeToolStripButton.PerformClick()
                                              scheda.OK.PerformClick()
                                          End Sub)
-        Rispondi(Of SchedaLavoro_Form)(Sub(lavoro)
-                                           lavoro.SelezionaAttivita_Button.PerformClick()
-                                           lavoro.Nome_LavoroTextBox.Text = "Analisi"
-                                           lavoro.Tempo_LavoroTextBox.Text = "8.30"
-                                           lavoro.OK.PerformClick()
+        Rispondi(Of SchedaLavoro_Form)(Sub(scheda)
+                                           scheda.SelezionaAttivita_Button.PerformClick()
+                                           scheda.Nome_LavoroTextBox.Text = lavoro
+                                           scheda.Tempo_LavoroTextBox.Text = tempo
+                                           scheda.OK.PerformClick()
                                        End Sub)
         Rispondi(Of SelezionaAttivita_Form)(Sub(selezione) selezione.OK.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub Timbra_records_today_with_its_work_and_the_month_totals()
+        Nuova_Attivita("Sviluppo gestionale")
+        Dim frm As Main_Form = Avvia()
+        Rispondi_Giorno({"8.30", "12.30", "13.30", "18.00"}, "Analisi", "8.30")
         frm.Nuovo_PresenzaToolStripButton.PerformClick()
 
         Assert.Equal("Cartellino timbrato.", Stato(frm))
@@ -101,20 +109,7 @@ Public Class PresenzeTests
         Nuova_Attivita("Assistenza")
         Dim frm As Main_Form = Avvia()
         Dim giorno As Integer = Seleziona_Giorno_Lavorativo(frm)
-        Rispondi(Of SchedaPresenza_Form)(Sub(scheda)
-                                             scheda.Entrata_MattinaTextBox.Text = "9.00"
-                                             scheda.Uscita_MattinaTextBox.Text = "13.00"
-                                             Invoca(scheda, "Imposta_Totali")
-                                             scheda.Nuovo_Lavoro_PresenzeToolStripButton.PerformClick()
-                                             scheda.OK.PerformClick()
-                                         End Sub)
-        Rispondi(Of SchedaLavoro_Form)(Sub(lavoro)
-                                           lavoro.SelezionaAttivita_Button.PerformClick()
-                                           lavoro.Nome_LavoroTextBox.Text = "Chiamata"
-                                           lavoro.Tempo_LavoroTextBox.Text = "4.00"
-                                           lavoro.OK.PerformClick()
-                                       End Sub)
-        Rispondi(Of SelezionaAttivita_Form)(Sub(selezione) selezione.OK.PerformClick())
+        Rispondi_Giorno({"9.00", "13.00", "", ""}, "Chiamata", "4.00")
         frm.Modifica_PresenzaToolStripButton.PerformClick()
         Assert.Equal("Cartellino modificato.", Stato(frm))
         Assert.Equal("04.00", frm.PresenzeDataGridView.Rows(giorno).Cells("Totale_OreColumn").Value)
@@ -157,20 +152,7 @@ Public Class PresenzeTests
         Dim frm As Main_Form = Avvia()
         Dim giorno As Integer = Seleziona_Giorno_Lavorativo(frm)
         Dim data As Date = CDate(frm.PresenzeDataGridView.Rows(giorno).Cells("Data_PresenzaColumn").Value)
-        Rispondi(Of SchedaPresenza_Form)(Sub(scheda)
-                                             scheda.Entrata_PomeriggioTextBox.Text = "14.00"
-                                             scheda.Uscita_PomeriggioTextBox.Text = "16.00"
-                                             Invoca(scheda, "Imposta_Totali")
-                                             scheda.Nuovo_Lavoro_PresenzeToolStripButton.PerformClick()
-                                             scheda.OK.PerformClick()
-                                         End Sub)
-        Rispondi(Of SchedaLavoro_Form)(Sub(lavoro)
-                                           lavoro.SelezionaAttivita_Button.PerformClick()
-                                           lavoro.Nome_LavoroTextBox.Text = "Riunione"
-                                           lavoro.Tempo_LavoroTextBox.Text = "2.00"
-                                           lavoro.OK.PerformClick()
-                                       End Sub)
-        Rispondi(Of SelezionaAttivita_Form)(Sub(selezione) selezione.OK.PerformClick())
+        Rispondi_Giorno({"", "", "14.00", "16.00"}, "Riunione", "2.00")
         frm.Modifica_PresenzaToolStripButton.PerformClick()
 
         Rispondi_Messaggio(DialogResult.Yes)

@@ -76,13 +76,17 @@ Public MustInherit Class Programma
         If messaggio Then f.DialogResult = DialogResult.Cancel
     End Sub
 
-    ''' <summary>Starts the main window and logs in through the login dialog that it opens.</summary>
-    Protected Function Avvia(Optional ByVal username As String = "admin", Optional ByVal password As String = "admin") As Main_Form
+    Protected Sub Rispondi_Login(ByVal username As String, ByVal password As String)
         Rispondi(Of Login_Form)(Sub(login)
                                     login.UsernameTextBox.Text = username
                                     login.PasswordTextBox.Text = password
                                     login.OK.PerformClick()
                                 End Sub)
+    End Sub
+
+    ''' <summary>Starts the main window and logs in through the login dialog that it opens.</summary>
+    Protected Function Avvia(Optional ByVal username As String = "admin", Optional ByVal password As String = "admin") As Main_Form
+        Rispondi_Login(username, password)
         Dim frm As Main_Form = Bellanor.My.MyProject.Forms.Main_Form
         frm.Show()
         Attendi(Function() Risposte.Count = 0)

@@ -68,11 +68,7 @@ Public Class SessioneTests
         Assert.False(frm.GestioneTabControl.Visible)
         Assert.False(frm.Menu_AmministrazioneToolStripMenuItem.Visible)
 
-        Rispondi(Of Login_Form)(Sub(login)
-                                    login.UsernameTextBox.Text = "admin"
-                                    login.PasswordTextBox.Text = "admin"
-                                    login.OK.PerformClick()
-                                End Sub)
+        Rispondi_Login("admin", "admin")
         frm.LoginToolStripMenuItem.PerformClick()
         Assert.Equal("Amministratore connesso al sistema.", Stato(frm))
         Assert.True(frm.GestioneTabControl.Visible)
