@@ -79,4 +79,26 @@ Public Class StampeTests
         frm.PrintPreview_PresenzaToolStripButton.PerformClick()
         Stampa_Due_Volte(frm, Function(n) n = 1)
     End Sub
+    <Fact>
+    Public Sub The_print_buttons_print_the_card_and_the_activity_report_after_the_print_dialog()
+        Dim frm As Main_Form = Avvia()
+        Dim stampa As New PreviewPrintController()
+        frm.PrintDocument.PrintController = stampa
+        Rispondi(Of Form)(Sub(stampante) stampante.DialogResult = DialogResult.OK)
+        frm.Print_PresenzaToolStripButton.PerformClick()
+        Assert.Single(stampa.GetPreviewPageInfo())
+
+        frm.GestioneTabControl.SelectedTab = frm.ATT_TabPage
+        frm.AttivitaDataGridView.CurrentCell = frm.AttivitaDataGridView.Rows(0).Cells("Nome_AttivitaColumn")
+        Rispondi(Of PrintPreviewDialog)(Sub(anteprima) anteprima.Close())
+        frm.PrintPreview_AttivitaToolStripButton.PerformClick()
+        Dim attese As Integer = Pagine(frm).Count
+        stampa = New PreviewPrintController()
+        frm.PrintDocument.PrintController = stampa
+        Rispondi(Of Form)(Sub(stampante) stampante.DialogResult = DialogResult.OK)
+        frm.Print_AttivitaToolStripButton.PerformClick()
+        Assert.Equal(attese, stampa.GetPreviewPageInfo().Length)
+        Assert.Equal("Pronto", Stato(frm))
+    End Sub
+
 End Class
