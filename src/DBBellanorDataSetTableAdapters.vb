@@ -17,7 +17,7 @@ Namespace DBBellanorDataSetTableAdapters
             Return table.TableName
         End Function
 
-        Private Function Crea_Comando(ByVal conn As OleDbConnection, ByVal testo As String) As OleDbCommand
+        Private Shared Function Crea_Comando(ByVal conn As OleDbConnection, ByVal testo As String) As OleDbCommand
             Return New OleDbCommand() With {.Connection = conn, .CommandText = testo, .UpdatedRowSource = UpdateRowSource.None}
         End Function
 
@@ -79,7 +79,7 @@ Namespace DBBellanorDataSetTableAdapters
         ''' </summary>
         Private Shared Sub Leggi_Contatore(ByVal e As Common.RowUpdatedEventArgs, ByVal contatore As DataColumn, ByVal conn As OleDbConnection)
             If e.StatementType <> StatementType.Insert OrElse e.Status <> UpdateStatus.Continue Then Exit Sub
-            Dim nuovo As Integer = CInt(New OleDbCommand() With {.Connection = conn, .CommandText = "SELECT last_insert_rowid()"}.ExecuteScalar())
+            Dim nuovo As Integer = CInt(Crea_Comando(conn, "SELECT last_insert_rowid()").ExecuteScalar())
             Dim occupato As DataRow = contatore.Table.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) r IsNot e.Row AndAlso r.RowState <> DataRowState.Deleted AndAlso nuovo.Equals(r(contatore)))
             If occupato IsNot Nothing Then occupato(contatore) = contatore.Table.Compute("MAX(" & contatore.ColumnName & ")", "") + 1
             e.Row(contatore) = nuovo

@@ -84,6 +84,24 @@ Public MustInherit Class Programma
                                 End Sub)
     End Sub
 
+    ''' <summary>Answers the user sheet of a new user, with the authorisation at the index given.</summary>
+    Protected Sub Rispondi_Nuovo_Utente(ByVal username As String, ByVal nome As String, ByVal cognome As String, ByVal indice As Integer, ByVal ore As String, Optional ByVal email As String = "")
+        Rispondi(Of SchedaUtente_Form)(Sub(scheda)
+                                           scheda.Username_UtenteTextBox.Text = username
+                                           scheda.Password_UtenteTextBox.Text = username & "!"
+                                           scheda.ConfermaPasswordTextBox.Text = username & "!"
+                                           scheda.Nome_UtenteTextBox.Text = nome
+                                           scheda.Cognome_UtenteTextBox.Text = cognome
+                                           scheda.Matricola_UtenteTextBox.Text = "7"
+                                           scheda.Cod_Sede_UtenteComboBox.SelectedIndex = 0
+                                           scheda.Cod_Qualifica_UtenteComboBox.SelectedIndex = indice
+                                           scheda.Cod_Autorizzazione_UtenteComboBox.SelectedIndex = indice
+                                           scheda.Ore_Lavorative_UtenteTextBox.Text = ore
+                                           scheda.EmailTextBox.Text = email
+                                           scheda.OK.PerformClick()
+                                       End Sub)
+    End Sub
+
     ''' <summary>Starts the main window and logs in through the login dialog that it opens.</summary>
     Protected Function Avvia(Optional ByVal username As String = "admin", Optional ByVal password As String = "admin") As Main_Form
         Rispondi_Login(username, password)

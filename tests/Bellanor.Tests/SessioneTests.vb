@@ -34,19 +34,7 @@ Public Class SessioneTests
     <Fact>
     Public Sub A_new_user_registers_from_the_login_and_gets_an_employee_contact()
         Rispondi(Of Login_Form)(Sub(login) login.Nuovo_UtenteButton.PerformClick())
-        Rispondi(Of SchedaUtente_Form)(Sub(scheda)
-                                           scheda.Username_UtenteTextBox.Text = "mrossi"
-                                           scheda.Password_UtenteTextBox.Text = "segreta"
-                                           scheda.ConfermaPasswordTextBox.Text = "segreta"
-                                           scheda.Nome_UtenteTextBox.Text = "Mario"
-                                           scheda.Cognome_UtenteTextBox.Text = "Rossi"
-                                           scheda.Matricola_UtenteTextBox.Text = "7"
-                                           scheda.Cod_Sede_UtenteComboBox.SelectedIndex = 0
-                                           scheda.Cod_Qualifica_UtenteComboBox.SelectedIndex = 0
-                                           scheda.Cod_Autorizzazione_UtenteComboBox.SelectedIndex = 0
-                                           scheda.Ore_Lavorative_UtenteTextBox.Text = "7.30"
-                                           scheda.OK.PerformClick()
-                                       End Sub)
+        Rispondi_Nuovo_Utente("mrossi", "Mario", "Rossi", 0, "7.30")
         Dim frm As Main_Form = Bellanor.My.MyProject.Forms.Main_Form
         frm.Show()
         Attendi(Function() Stato(frm).EndsWith("connesso al sistema."))

@@ -11,20 +11,7 @@ Public Class UtentiTests
     Public Sub Users_are_added_with_their_contact_edited_and_deleted_with_their_work_and_attendance()
         Dim frm As Main_Form = Avvia()
         frm.GestioneTabControl.SelectedTab = frm.UTE_TabPage
-        Rispondi(Of SchedaUtente_Form)(Sub(scheda)
-                                           scheda.Username_UtenteTextBox.Text = "gverdi"
-                                           scheda.Password_UtenteTextBox.Text = "pwd"
-                                           scheda.ConfermaPasswordTextBox.Text = "pwd"
-                                           scheda.Nome_UtenteTextBox.Text = "Giulia"
-                                           scheda.Cognome_UtenteTextBox.Text = "Verdi"
-                                           scheda.Matricola_UtenteTextBox.Text = "12"
-                                           scheda.Cod_Sede_UtenteComboBox.SelectedIndex = 0
-                                           scheda.Cod_Qualifica_UtenteComboBox.SelectedIndex = 1
-                                           scheda.Cod_Autorizzazione_UtenteComboBox.SelectedIndex = 1
-                                           scheda.Ore_Lavorative_UtenteTextBox.Text = "6.00"
-                                           scheda.EmailTextBox.Text = "giulia@verdi.example"
-                                           scheda.OK.PerformClick()
-                                       End Sub)
+        Rispondi_Nuovo_Utente("gverdi", "Giulia", "Verdi", 1, "6.00", "giulia@verdi.example")
         frm.Nuovo_UtenteToolStripButton.PerformClick()
         Assert.Equal("Nuovo utente inserito.", Stato(frm))
         Assert.Equal("Giulia", frm.UtentiDataGridView.CurrentRow.Cells("Nome_UtenteColumn").Value)
