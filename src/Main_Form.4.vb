@@ -124,6 +124,10 @@ Partial Public Class Main_Form
         PrintDocument.DefaultPageSettings.Margins.Right = 20
 
         ' Inizializza le variabili
+        ' The year picker goes back to its start value while objData is Nothing, so that the next
+        ' login makes and shows the user's card as the first login of a run does.
+        objData = Nothing
+        Anno_CalendarioNumericUpDown.Value = Anno_CalendarioNumericUpDown.Minimum
         objData = New Data_Class()
         Filtro = New Filtro_Class()
 

@@ -302,7 +302,7 @@ Public Class SchedaAttivita_Form
     End Sub
     Private Sub Apri_File_PropostaButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apri_File_PropostaButton.Click
         'Apri file di proposta
-        System.Diagnostics.Process.Start("xdg-open", Chr(34) & DirCopy & File_PropostaTextBox.Text & Chr(34))
+        System.Diagnostics.Process.Start("xdg-open", Chr(34) & (DirCopy & File_PropostaTextBox.Text).Replace("\", IO.Path.DirectorySeparatorChar) & Chr(34))
     End Sub
 #End Region
 #Region "FILE_PROPOSTA"

@@ -98,8 +98,9 @@ Public Class AttivitaTests
         Rispondi_Messaggio(DialogResult.Yes)
         frm.Modifica_AttivitaToolStripButton.PerformClick()
         Assert.Equal("Attività modificata.", Stato(frm))
+        ' The desktop gets the path of the copy as it stands on this machine.
         Attendi(Function() File.Exists(aperti))
-        Assert.Equal(copia, File.ReadAllText(aperti).Trim().Replace("\", "/"))
+        Assert.Equal(copia, File.ReadAllText(aperti).Trim())
         Assert.False(File.Exists(copia))
         dati.Load_DataSet("ATT1")
         Assert.Equal("Chiusa", dati.Get_Row_Attivita(id).Stato_Attivita)

@@ -64,4 +64,15 @@ Public Class SessioneTests
         frm.EsciToolStripMenuItem.PerformClick()
         Assert.True(frm.IsDisposed OrElse Not frm.Visible)
     End Sub
+
+    <Fact>
+    Public Sub A_login_after_a_logout_makes_and_shows_the_card_of_a_user_with_no_days()
+        Dim frm As Main_Form = Avvia()
+        frm.LogoutToolStripMenuItem.PerformClick()
+        Rispondi(Of Login_Form)(Sub(login) login.Nuovo_UtenteButton.PerformClick())
+        Rispondi_Nuovo_Utente("mrossi", "Mario", "Rossi", 0, "7.30")
+        frm.LoginToolStripMenuItem.PerformClick()
+        Assert.Equal("Mario connesso al sistema.", Stato(frm))
+        Assert.Equal(Date.DaysInMonth(Now.Year, Now.Month), frm.PresenzeDataGridView.RowCount)
+    End Sub
 End Class
