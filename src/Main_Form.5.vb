@@ -24,6 +24,9 @@ Partial Public Class Main_Form
             Case "ATT"
                 ' Caricamento Dati
                 objData.Load_DataSet("ATT1")
+                ' Mono's combo drops its selection, unannounced, when its list of areas is filled
+                ' again; it is put back on the list's current area, as the area filter reads it.
+                Filtro_AreaComboBox.SelectedIndex = objData.AreeBindingSource.Position
                 'Navigator
                 Set_Attivita_Navigator()
                 'Menu Filtro

@@ -51,6 +51,22 @@ Public Class AttivitaTests
         frm.RicercaTextBox.Text = "cliente"
         Assert.Equal({"Portale"}, elenco())
     End Sub
+
+    <Fact>
+    Public Sub Coming_back_to_the_activities_with_all_areas_ticked_lists_them_again()
+        Dim web As Integer = Nuova_Area("WEB", "ACME")
+        Nuova_Attivita("Portale", web)
+        Nuova_Attivita("Magazzino", Nuova_Area("ERP", "BETA"))
+        Dim frm As Main_Form = Avvia()
+        Invoca(frm, "Menu_AttivitaLinkLabel_LinkClicked", frm.Menu_AttivitaLinkLabel, Nothing)
+        frm.Area_AttivitaCheckBox.Checked = True
+        Assert.Equal(2, frm.AttivitaDataGridView.RowCount)
+        Invoca(frm, "RubricaLinkLabel_LinkClicked", frm.RubricaLinkLabel, Nothing)
+        Invoca(frm, "Menu_AttivitaLinkLabel_LinkClicked", frm.Menu_AttivitaLinkLabel, Nothing)
+        ' Entering the tab filters on the first area again, shown in the combo.
+        Assert.Equal(web, frm.Filtro_AreaComboBox.SelectedValue)
+        Assert.Equal("Portale", frm.AttivitaDataGridView.Rows.Cast(Of DataGridViewRow)().Single().Cells("Nome_AttivitaColumn").Value)
+    End Sub
     <Fact>
     Public Sub Nuovo_and_Modifica_keep_an_activity_with_its_area_and_proposal_file_and_Elimina_removes_it()
         Dim web As Integer = Nuova_Area("WEB", "ACME")
