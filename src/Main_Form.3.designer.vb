@@ -594,6 +594,7 @@ Partial Class Main_Form
         Me.AttivitaDataGridView.DefaultCellStyle = DataGridViewCellStyle3
         Me.AttivitaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AttivitaDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.AttivitaDataGridView.ReadOnly = True
         Me.AttivitaDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.AttivitaDataGridView.Name = "AttivitaDataGridView"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -876,6 +877,7 @@ Partial Class Main_Form
         Me.Lavori_AttivitaDataGridView.DefaultCellStyle = DataGridViewCellStyle9
         Me.Lavori_AttivitaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lavori_AttivitaDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.Lavori_AttivitaDataGridView.ReadOnly = True
         Me.Lavori_AttivitaDataGridView.Location = New System.Drawing.Point(0, 52)
         Me.Lavori_AttivitaDataGridView.Name = "Lavori_AttivitaDataGridView"
         DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

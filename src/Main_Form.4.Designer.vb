@@ -360,6 +360,7 @@ Partial Class Main_Form
         Me.ContattiDataGridView.DefaultCellStyle = DataGridViewCellStyle7
         Me.ContattiDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ContattiDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.ContattiDataGridView.ReadOnly = True
         Me.ContattiDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.ContattiDataGridView.Name = "ContattiDataGridView"
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -148,6 +148,7 @@ Partial Class Main_Form
         Me.Lavori_PresenzeDataGridView.DefaultCellStyle = DataGridViewCellStyle26
         Me.Lavori_PresenzeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lavori_PresenzeDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.Lavori_PresenzeDataGridView.ReadOnly = True
         Me.Lavori_PresenzeDataGridView.Location = New System.Drawing.Point(0, 52)
         Me.Lavori_PresenzeDataGridView.Name = "Lavori_PresenzeDataGridView"
         DataGridViewCellStyle63.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -477,6 +478,7 @@ Partial Class Main_Form
         Me.SediDataGridView.DefaultCellStyle = DataGridViewCellStyle56
         Me.SediDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SediDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.SediDataGridView.ReadOnly = True
         Me.SediDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.SediDataGridView.Name = "SediDataGridView"
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -700,6 +702,7 @@ Partial Class Main_Form
         Me.UtentiSedeDataGridView.DefaultCellStyle = DataGridViewCellStyle5
         Me.UtentiSedeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UtentiSedeDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.UtentiSedeDataGridView.ReadOnly = True
         Me.UtentiSedeDataGridView.Location = New System.Drawing.Point(0, 52)
         Me.UtentiSedeDataGridView.Name = "UtentiSedeDataGridView"
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

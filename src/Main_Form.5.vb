@@ -191,6 +191,13 @@ Partial Public Class Main_Form
 
         'Bidning della scheda corrente
         objData.Imposta_BindingSource()
+        ' The grids of the rows under a selected row are bound again now that the tab's data is
+        ' loaded.
+        Imposta_Presenze()
+        Imposta_Attivita()
+        Imposta_Clienti()
+        Imposta_Sedi()
+        Imposta_Utenti()
 
     End Sub
 

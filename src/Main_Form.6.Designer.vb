@@ -139,6 +139,7 @@ Partial Class Main_Form
         Me.AutorizzazioniDataGridView.DefaultCellStyle = DataGridViewCellStyle3
         Me.AutorizzazioniDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AutorizzazioniDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.AutorizzazioniDataGridView.ReadOnly = True
         Me.AutorizzazioniDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.AutorizzazioniDataGridView.Name = "AutorizzazioniDataGridView"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -351,6 +352,7 @@ Partial Class Main_Form
         Me.QualificheDataGridView.DefaultCellStyle = DataGridViewCellStyle8
         Me.QualificheDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.QualificheDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.QualificheDataGridView.ReadOnly = True
         Me.QualificheDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.QualificheDataGridView.Name = "QualificheDataGridView"
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -578,6 +580,7 @@ Partial Class Main_Form
         Me.ClientiDataGridView.DefaultCellStyle = DataGridViewCellStyle13
         Me.ClientiDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ClientiDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.ClientiDataGridView.ReadOnly = True
         Me.ClientiDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.ClientiDataGridView.Name = "ClientiDataGridView"
         DataGridViewCellStyle14.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -778,6 +781,7 @@ Partial Class Main_Form
         Me.AreeClienteDataGridView.DefaultCellStyle = DataGridViewCellStyle18
         Me.AreeClienteDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AreeClienteDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.AreeClienteDataGridView.ReadOnly = True
         Me.AreeClienteDataGridView.Location = New System.Drawing.Point(0, 52)
         Me.AreeClienteDataGridView.Name = "AreeClienteDataGridView"
         DataGridViewCellStyle19.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

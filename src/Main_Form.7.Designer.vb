@@ -158,6 +158,7 @@ Partial Class Main_Form
         Me.AreeDataGridView.DefaultCellStyle = DataGridViewCellStyle93
         Me.AreeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AreeDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.AreeDataGridView.ReadOnly = True
         Me.AreeDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.AreeDataGridView.Name = "AreeDataGridView"
         DataGridViewCellStyle90.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -400,6 +401,7 @@ Partial Class Main_Form
         Me.UtentiDataGridView.DefaultCellStyle = DataGridViewCellStyle85
         Me.UtentiDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UtentiDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.UtentiDataGridView.ReadOnly = True
         Me.UtentiDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.UtentiDataGridView.Name = "UtentiDataGridView"
         DataGridViewCellStyle86.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -686,6 +688,7 @@ Partial Class Main_Form
         Me.LavoriUtenteDataGridView.DefaultCellStyle = DataGridViewCellStyle97
         Me.LavoriUtenteDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LavoriUtenteDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.LavoriUtenteDataGridView.ReadOnly = True
         Me.LavoriUtenteDataGridView.Location = New System.Drawing.Point(0, 52)
         Me.LavoriUtenteDataGridView.Name = "LavoriUtenteDataGridView"
         DataGridViewCellStyle98.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -477,6 +477,7 @@ Partial Class SchedaAttivitaUtente_Form
         Me.AttivitaDataGridView.DefaultCellStyle = DataGridViewCellStyle4
         Me.AttivitaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AttivitaDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.AttivitaDataGridView.ReadOnly = True
         Me.AttivitaDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.AttivitaDataGridView.Name = "AttivitaDataGridView"
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -767,6 +768,7 @@ Partial Class SchedaAttivitaUtente_Form
         Me.Lavori_AttivitaDataGridView.DefaultCellStyle = DataGridViewCellStyle2
         Me.Lavori_AttivitaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lavori_AttivitaDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.Lavori_AttivitaDataGridView.ReadOnly = True
         Me.Lavori_AttivitaDataGridView.Location = New System.Drawing.Point(0, 52)
         Me.Lavori_AttivitaDataGridView.Name = "Lavori_AttivitaDataGridView"
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

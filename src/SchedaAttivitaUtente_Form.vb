@@ -72,9 +72,9 @@ Public Class SchedaAttivitaUtente_Form
         '   Settaggio proprietà iniziale interfaccia
         Me.Open_Finestra_LavoriAttivita(False)
 
-        '   Load dei binding source
-        Imposta_Attivita()
+        '   Load dei binding source, once the data is loaded
         objdata.Load_DataSet("")
+        Imposta_Attivita()
 
         '   Filtri iniziali
         Row_Utente = objdata.Get_Row_Utenti(Me.Cod_Utente)

@@ -87,6 +87,7 @@ Partial Class SchedaFesteStandard_Form
         Me.FestiviDataGridView.DefaultCellStyle = DataGridViewCellStyle6
         Me.FestiviDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FestiviDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.FestiviDataGridView.ReadOnly = True
         Me.FestiviDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.FestiviDataGridView.Name = "FestiviDataGridView"
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -584,6 +584,7 @@ Partial Class SchedaPresenza_Form
         Me.Lavori_PresenzeDataGridView.DefaultCellStyle = CellStyle17
         Me.Lavori_PresenzeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lavori_PresenzeDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.Lavori_PresenzeDataGridView.ReadOnly = True
         Me.Lavori_PresenzeDataGridView.Location = New System.Drawing.Point(3, 28)
         Me.Lavori_PresenzeDataGridView.Name = "Lavori_PresenzeDataGridView"
         CellStyle18.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -659,6 +659,7 @@ Partial Class SchedaPresenzeUtente_Form
         Me.Lavori_PresenzeDataGridView.DefaultCellStyle = DataGridViewCellStyle88
         Me.Lavori_PresenzeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lavori_PresenzeDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.Lavori_PresenzeDataGridView.ReadOnly = True
         Me.Lavori_PresenzeDataGridView.Location = New System.Drawing.Point(0, 52)
         Me.Lavori_PresenzeDataGridView.Name = "Lavori_PresenzeDataGridView"
         DataGridViewCellStyle89.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

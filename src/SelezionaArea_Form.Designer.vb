@@ -174,6 +174,7 @@ Partial Class SelezionaArea_Form
         Me.AreeDataGridView.DefaultCellStyle = DataGridViewCellStyle3
         Me.AreeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AreeDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.AreeDataGridView.ReadOnly = True
         Me.AreeDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.AreeDataGridView.Name = "AreeDataGridView"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

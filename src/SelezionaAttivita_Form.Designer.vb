@@ -408,6 +408,7 @@ Partial Class SelezionaAttivita_Form
         Me.AttivitaDataGridView.DefaultCellStyle = DataGridViewCellStyle3
         Me.AttivitaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AttivitaDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        Me.AttivitaDataGridView.ReadOnly = True
         Me.AttivitaDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.AttivitaDataGridView.Name = "AttivitaDataGridView"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

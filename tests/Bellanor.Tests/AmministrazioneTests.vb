@@ -25,6 +25,8 @@ Public Class AmministrazioneTests
         Assert.Contains("PROVA", nomi())
 
         griglia.CurrentCell = griglia.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(colonna).Value) = "PROVA").Cells(colonna)
+        ' A click on the current cell asks the grid for an edit, which its rows do not allow.
+        Assert.False(griglia.BeginEdit(True))
         Rispondi(Of T)(Sub(s) compila(s, "PROVA DUE"))
         pulsanti(1).PerformClick()
         Assert.Contains(esito(1), Stato(frm))
@@ -60,6 +62,24 @@ Public Class AmministrazioneTests
         Dim chiuso As Integer = frm.Scheda_ClientiSplitContainer.SplitterDistance
         frm.Resize_Aree_ClienteToolStripButton.PerformClick()
         Assert.NotEqual(chiuso, frm.Scheda_ClientiSplitContainer.SplitterDistance)
+    End Sub
+
+    <Fact>
+    Public Sub The_areas_of_each_client_show_once_clients_and_areas_arrive()
+        Dim frm As Main_Form = Avvia()
+        frm.GestioneTabControl.SelectedTab = frm.CLI_TabPage
+        Dim griglia As DataGridView = frm.AreeClienteDataGridView
+        ' With no client yet the grid keeps its own four columns.
+        Assert.Equal(4, griglia.ColumnCount)
+        Nuova_Area("WEB", "ACME")
+        Nuova_Area("ERP", "BETA")
+        frm.GestioneTabControl.SelectedTab = frm.ARE_TabPage
+        frm.GestioneTabControl.SelectedTab = frm.CLI_TabPage
+        For Each cliente In {(0, "WEB"), (1, "ERP")}
+            frm.ClientiDataGridView.CurrentCell = frm.ClientiDataGridView.Rows(cliente.Item1).Cells("Nome_ClienteColumn")
+            griglia.Refresh()
+            Assert.Equal(cliente.Item2, griglia.Rows.Cast(Of DataGridViewRow)().Single().Cells("DataGridViewTextBoxColumn9").FormattedValue)
+        Next
     End Sub
 
     <Fact>

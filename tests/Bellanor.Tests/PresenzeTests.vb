@@ -113,7 +113,9 @@ Public Class PresenzeTests
         frm.Modifica_PresenzaToolStripButton.PerformClick()
         Assert.Equal("Cartellino modificato.", Stato(frm))
         Assert.Equal("04.00", frm.PresenzeDataGridView.Rows(giorno).Cells("Totale_OreColumn").Value)
-        Assert.Equal(1, frm.Lavori_PresenzeDataGridView.RowCount)
+        Dim riga As DataGridViewRow = frm.Lavori_PresenzeDataGridView.Rows.Cast(Of DataGridViewRow)().Single()
+        Assert.Equal("Chiamata", riga.Cells("Nome_Lavoro_PresenzaColumn").FormattedValue)
+        Assert.Equal("04.00", riga.Cells("Tempo_Lavoro_PresenzaColumn").FormattedValue)
 
         ' The work entry is renamed, then deleted; the times no longer match the work, so OK is
         ' refused, until Ferie clears the times.
