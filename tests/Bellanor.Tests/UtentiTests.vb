@@ -88,10 +88,11 @@ Public Class UtentiTests
         frm.GestioneTabControl.SelectedTab = frm.UTE_TabPage
         Seleziona(frm.UtentiDataGridView, "Nome_UtenteColumn", "Luca")
         Dim lavorate, sospese As String()
-        Dim esito As String = ""
+        Dim esito As String = "", lavoro As String = ""
         Rispondi(Of SchedaAttivitaUtente_Form)(Sub(scheda)
                                                    Dim elenco As Func(Of String()) = Function() scheda.AttivitaDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Nome_AttivitaColumn").Value)).ToArray()
                                                    lavorate = elenco()
+                                                   lavoro = CStr(scheda.Lavori_AttivitaDataGridView.Rows(0).Cells("Nome_LavoroColumn").FormattedValue)
                                                    scheda.Sospese_AttivitaRadioButton.Checked = True
                                                    sospese = elenco()
                                                    scheda.Tutte_AttivitaRadioButton.Checked = True
@@ -106,6 +107,7 @@ Public Class UtentiTests
         frm.Attivita_UtenteToolStripButton.PerformClick()
 
         Assert.Equal({"Supporto", "Migrazione"}, lavorate)
+        Assert.Equal("Lavoro 1", lavoro)
         Assert.Equal({"Supporto"}, sospese)
         Assert.Equal("Attività modificata.", esito)
     End Sub
