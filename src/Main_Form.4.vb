@@ -395,10 +395,6 @@ Partial Public Class Main_Form
             Cod_Qualifica_UtenteSedeColumn.ValueMember = "ID_Qualifica"
             Cod_Qualifica_UtenteSedeColumn.DisplayMember = "Nome_Qualifica"
             Cod_Qualifica_UtenteSedeColumn.DataSource = objData.DbBellanorDataSet.Tab_Qualifiche
-            ' Only the designer's columns, bound again on the rows now there: under Mono a grid keeps
-            ' the columns it took when its source followed an empty parent.
-            UtentiSedeDataGridView.AutoGenerateColumns = False
-            UtentiSedeDataGridView.DataSource = Nothing
             UtentiSedeDataGridView.DataSource = objData.UtentiSedeBindingSource
             UtentiSedeBindingNavigator.BindingSource = objData.UtentiSedeBindingSource
 
@@ -447,10 +443,6 @@ Partial Public Class Main_Form
             Cod_Cliente_AreaClienteColumn.ValueMember = "ID_Cliente"
             Cod_Cliente_AreaClienteColumn.DisplayMember = "Nome_Cliente"
             Cod_Cliente_AreaClienteColumn.DataSource = objData.DbBellanorDataSet.Tab_Clienti
-            ' Only the designer's columns, bound again on the rows now there: under Mono a grid keeps
-            ' the columns it took when its source followed an empty parent.
-            AreeClienteDataGridView.AutoGenerateColumns = False
-            AreeClienteDataGridView.DataSource = Nothing
             AreeClienteDataGridView.DataSource = objData.AreeClienteBindingSource
             AreeClienteBindingNavigator.BindingSource = objData.AreeClienteBindingSource
 
@@ -499,10 +491,6 @@ Partial Public Class Main_Form
             Cod_Attivita_LavoriUtenteColumn.ValueMember = "ID_Attivita"
             Cod_Attivita_LavoriUtenteColumn.DisplayMember = "Nome_Attivita"
             Cod_Attivita_LavoriUtenteColumn.DataSource = objData.DbBellanorDataSet.Tab_Attivita
-            ' Only the designer's columns, bound again on the rows now there: under Mono a grid keeps
-            ' the columns it took when its source followed an empty parent.
-            LavoriUtenteDataGridView.AutoGenerateColumns = False
-            LavoriUtenteDataGridView.DataSource = Nothing
             LavoriUtenteDataGridView.DataSource = objData.LavoriUtenteBindingSource
             LavoriUtenteBindingNavigator.BindingSource = objData.LavoriUtenteBindingSource
 
@@ -544,10 +532,6 @@ Partial Public Class Main_Form
             Cod_Utente_LavoroColumn.ValueMember = "ID_Utente"
             Cod_Utente_LavoroColumn.DisplayMember = "Username_Utente"
             Cod_Utente_LavoroColumn.DataSource = objData.DbBellanorDataSet.Tab_Utenti
-            ' Only the designer's columns, bound again on the rows now there: under Mono a grid keeps
-            ' the columns it took when its source followed an empty parent.
-            Lavori_AttivitaDataGridView.AutoGenerateColumns = False
-            Lavori_AttivitaDataGridView.DataSource = Nothing
             Lavori_AttivitaDataGridView.DataSource = objData.LavoriAttivitaBindingSource
             Lavori_AttivitaBindingNavigator.BindingSource = objData.LavoriAttivitaBindingSource
 
@@ -586,10 +570,6 @@ Partial Public Class Main_Form
             Cod_Utente_Lavoro_PresenzaColumn.ValueMember = "ID_Utente"
             Cod_Utente_Lavoro_PresenzaColumn.DisplayMember = "Username_Utente"
             Cod_Utente_Lavoro_PresenzaColumn.DataSource = objData.DbBellanorDataSet.Tab_Utenti
-            ' Only the designer's columns, bound again on the rows now there: under Mono a grid keeps
-            ' the columns it took when its source followed an empty parent.
-            Lavori_PresenzeDataGridView.AutoGenerateColumns = False
-            Lavori_PresenzeDataGridView.DataSource = Nothing
             Lavori_PresenzeDataGridView.DataSource = objData.LavoriPresenzeBindingSource
             Lavori_PresenzeBindingNavigator.BindingSource = objData.LavoriPresenzeBindingSource
 

@@ -193,11 +193,9 @@ Partial Public Class Main_Form
         objData.Imposta_BindingSource()
         ' The grids of the rows under a selected row are bound again now that the tab's data is
         ' loaded.
-        Imposta_Presenze()
-        Imposta_Attivita()
-        Imposta_Clienti()
-        Imposta_Sedi()
-        Imposta_Utenti()
+        For Each griglia As DataGridView In {Lavori_PresenzeDataGridView, Lavori_AttivitaDataGridView, AreeClienteDataGridView, UtentiSedeDataGridView, LavoriUtenteDataGridView}
+            Ricollega_Griglia(griglia)
+        Next
 
     End Sub
 

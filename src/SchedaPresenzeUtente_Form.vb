@@ -44,9 +44,6 @@ Public Class SchedaPresenzeUtente_Form
             Cod_Utente_Lavoro_PresenzaColumn.DisplayMember = "Username_Utente"
             Cod_Utente_Lavoro_PresenzaColumn.DataSource = objData.DbBellanorDataSet.Tab_Utenti
 
-            ' Bound again on the rows now there: under Mono a grid keeps the columns it took when its
-            ' source followed an empty parent.
-            Lavori_PresenzeDataGridView.DataSource = Nothing
             Lavori_PresenzeDataGridView.DataSource = objData.LavoriPresenzeBindingSource
             Lavori_PresenzeBindingNavigator.BindingSource = objData.LavoriPresenzeBindingSource
 
@@ -517,7 +514,7 @@ Public Class SchedaPresenzeUtente_Form
         'Stessa cosa per la ComoBox del mese
         Mese_CalendarioComboBox.SelectedIndex = Now.Month - 1
         ' The month's card now exists, so the grid of its work is bound again on its rows.
-        Imposta_Presenze()
+        Ricollega_Griglia(Lavori_PresenzeDataGridView)
 
         ' CurrentChanged is handled only from here on, so the label is set by hand below for the
         ' row already current.

@@ -11,6 +11,18 @@ Module VBNetUtility
     End Function
 
     ''' <summary>
+    ''' Binds a grid again to its own source, with only the designer's columns. Under Mono a grid
+    ''' keeps the columns it took when its source, following a parent row, was bound while the
+    ''' parent was empty; binding it again once the rows are there gives it their columns.
+    ''' </summary>
+    Public Sub Ricollega_Griglia(ByVal griglia As DataGridView)
+        Dim origine As Object = griglia.DataSource
+        griglia.AutoGenerateColumns = False
+        griglia.DataSource = Nothing
+        griglia.DataSource = origine
+    End Sub
+
+    ''' <summary>
     ''' Writes to the default instance of Main_Form, so that form must already be loaded.
     ''' </summary>
     Public Sub Set_StatusMess(ByVal mess As String)
