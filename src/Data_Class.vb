@@ -272,6 +272,7 @@ Public Class Data_Class
                     Tab_ClientiTableAdapter.Fill(DbBellanorDataSet.Tab_Clienti)
                     Tab_ContattiTableAdapter.Fill(DbBellanorDataSet.Tab_Contatti)
                     Tab_FestiviTableAdapter.Fill(DbBellanorDataSet.Tab_Festivi)
+                    Tab_Feste_StandardTableAdapter.Fill(DbBellanorDataSet.Tab_Feste_Standard)
                     Tab_LavoriTableAdapter.Fill(DbBellanorDataSet.Tab_Lavori)
                     Tab_SediTableAdapter.Fill(DbBellanorDataSet.Tab_Sedi)
                     Tab_UtentiTableAdapter.Fill(DbBellanorDataSet.Tab_Utenti)
