@@ -63,8 +63,8 @@ Public Class Filtro_Class
     Public Sub Set_Periodo(ByVal scheda As String, ByVal anno As Integer?, ByVal mese As Integer?)
         Indice = Set_Indice(scheda)
         If Indice.HasValue Then
-            Me.Anno(Indice) = anno
-            Me.Mese(Indice) = mese
+            Me.Anno(Indice) = anno.GetValueOrDefault()
+            Me.Mese(Indice) = mese.GetValueOrDefault()
         End If
     End Sub
 
@@ -159,6 +159,7 @@ Public Class Filtro_Class
     ''' </summary>
     Public Sub Reset_Filtro(ByVal scheda As String)
         Indice = Set_Indice(scheda)
+        If Not Indice.HasValue Then Exit Sub
         Me.Anno(Indice) = 0
         Me.Mese(Indice) = 0
         Me.Cod_Area(Indice) = 0
