@@ -7,13 +7,14 @@ Partial Public Class Main_Form
     ''' used to read off the coordinates for placing text.
     ''' </summary>
     Private Sub GrigliaStampa(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim Font_Griglia As New Font("Arial", 6, FontStyle.Regular)
         e.Graphics.DrawRectangle(Pens.Red, 20, 20, 780, 1130)
         For i = 0 To 1100
             If i Mod 50 = 0 Then
                 e.Graphics.DrawRectangle(Pens.Red, i - 1, 40, 3, 20)
                 ' The integer is converted to its text implicitly by DrawString's string
                 ' parameter.
-                e.Graphics.DrawString(i, New Font("Arial", 6, FontStyle.Regular), Brushes.Black, i, 50)
+                e.Graphics.DrawString(i, Font_Griglia, Brushes.Black, i, 50)
             End If
             If i Mod 10 = 0 Then
                 e.Graphics.DrawLine(Pens.Gray, i, 0, i + 1, 1500)
@@ -23,13 +24,14 @@ Partial Public Class Main_Form
         For j = 0 To 1500
             If j Mod 50 = 0 Then
                 e.Graphics.DrawRectangle(Pens.Red, 40, j - 1, 20, 3)
-                e.Graphics.DrawString(j, New Font("Arial", 6, FontStyle.Regular), Brushes.Black, 50, j)
+                e.Graphics.DrawString(j, Font_Griglia, Brushes.Black, 50, j)
             End If
             If j Mod 10 = 0 Then
                 e.Graphics.DrawLine(Pens.Gray, 0, j, 1100, j + 1)
             End If
 
         Next j
+        Font_Griglia.Dispose()
     End Sub
 #End Region
 
@@ -37,6 +39,7 @@ Partial Public Class Main_Form
     Public Sub Imposta_Pagina(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim Font_Normale_Bold As New Font("Arial", 8, FontStyle.Bold)
         Dim C_Nero As Color = Color.Black
+        Dim Pennello_Nero As New SolidBrush(C_Nero)
 
         Dim objRowUtente As DBBellanorDataSet.Tab_UtentiRow
         objRowUtente = objData.Get_Row_Utenti(objData.User_ID)
@@ -48,12 +51,14 @@ Partial Public Class Main_Form
         ' Right-aligns the logo with a 10 px gap from the margin width.
         e.Graphics.DrawImage(My.Resources.LogoBellanor_small, Dimensione.X - My.Resources.LogoBellanor_small.Width - 10, 0)
         ' The text is raised by one line height so that it sits on the logo's bottom edge.
-        e.Graphics.DrawString("Bellanor informatica S.r.l.  -  " + NomeStampa, Font_Normale_Bold, New SolidBrush(C_Nero), 0, My.Resources.LogoBellanor_small.Height - Font_Normale_Bold.Height)
+        e.Graphics.DrawString("Bellanor informatica S.r.l.  -  " + NomeStampa, Font_Normale_Bold, Pennello_Nero, 0, My.Resources.LogoBellanor_small.Height - Font_Normale_Bold.Height)
         e.Graphics.DrawLine(Pens.Gray, 0, My.Resources.LogoBellanor_small.Height + 2, Dimensione.X, My.Resources.LogoBellanor_small.Height + 3)
 
         ' The footer rule sits 3 px above the footer text at the bottom margin.
         e.Graphics.DrawLine(Pens.Gray, 0, e.MarginBounds.Bottom - Font_Normale_Bold.Height - 3, Dimensione.X, e.MarginBounds.Bottom - Font_Normale_Bold.Height - 2)
-        e.Graphics.DrawString("Stampa del " & Now.Date & "  -  Utente: " & objRowUtente.Nome_Utente & " " & objRowUtente.Cognome_Utente, Font_Normale_Bold, New SolidBrush(C_Nero), 0, e.MarginBounds.Bottom - Font_Normale_Bold.Height)
+        e.Graphics.DrawString("Stampa del " & Now.Date & "  -  Utente: " & objRowUtente.Nome_Utente & " " & objRowUtente.Cognome_Utente, Font_Normale_Bold, Pennello_Nero, 0, e.MarginBounds.Bottom - Font_Normale_Bold.Height)
+        Pennello_Nero.Dispose()
+        Font_Normale_Bold.Dispose()
 
     End Sub
 
@@ -115,20 +120,13 @@ Partial Public Class Main_Form
         ' is drawn.
         Data = dg.Rows(0).Cells("Data_PresenzaColumn").Value
         Giorno = Data.Date
-        ' Splitting on "/" only gives day, month and year when the current culture writes dates as
-        ' d/M/yyyy. Some cultures use another order or separator, and then the wrong part is taken
-        ' as the month, or the index is out of range.
-        Dim Stringa As String = Giorno.ToString
-        Dim Dati As Array = Stringa.Split("/")
-
         Dim MESE As String = String.Empty
         Dim MESI() As String = {"Gennaio", "Febbraio", "Marzo", "Aprile", "Maggio", "Giugno", "Luglio", "Agosto", "Settembre", "Ottobre", "Novembre", "Dicembre"}
-        ' Dati(1) is the month text. For "05/03/2024 00:00:00" it is "03", which picks MESI(2) =
+        ' The month number picks the name. For 5 March 2024 it is 3, which picks MESI(2) =
         ' "Marzo".
-        MESE = MESI(CInt(Dati(1)) - 1)
-        ' Dati(2) still carries the time, as in "2024 00:00:00", so Remove(4) keeps only the year.
-        ' A year part shorter than 4 characters throws.
-        Dim ANNO As String = Dati(2).ToString.Remove(4)
+        MESE = MESI(Giorno.Month - 1)
+        ' Only the year of the date is kept.
+        Dim ANNO As String = Giorno.Year.ToString
 
         e.Graphics.DrawString(MESE & " " & ANNO, Font_Title_bold, Brushes.DarkBlue, Point_Cursore.X + 160 + 10, Point_Cursore.Y + 60)
 
@@ -339,6 +337,11 @@ Partial Public Class Main_Form
         e.Graphics.DrawString(VBNetUtility.Get_Time_From_Minuti(totali.permessi.TotalMinutes), Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + (Altezza_Riga * 8) + (Larghezza_Colonna / 2), Point_Cursore.Y + (Larghezza_Colonna * Indice_Riga) + (Larghezza_Colonna / 4) + 10)
         e.Graphics.DrawString(totali.Giorni_Mal, Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + (Altezza_Riga * 9) + (Larghezza_Colonna / 2), Point_Cursore.Y + (Larghezza_Colonna * Indice_Riga) + (Larghezza_Colonna / 4) + 10)
         e.Graphics.DrawString(totali.Giorni_Fer, Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + (Altezza_Riga * 10) + (Larghezza_Colonna / 2), Point_Cursore.Y + (Larghezza_Colonna * Indice_Riga) + (Larghezza_Colonna / 4) + 10)
+        Font_Normale_Bold.Dispose()
+        Font_Normale.Dispose()
+        Font_Title_bold.Dispose()
+        Font_Title_Italic.Dispose()
+        Font_Grande.Dispose()
 
 
         ' This method never sets HasMorePages, so the branch depends on what was set before the
