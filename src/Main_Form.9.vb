@@ -34,18 +34,22 @@ Partial Public Class Main_Form
       ' The area code returned by the dialog selects the filter combo item with that value.
       Filtro_AreaComboBox.SelectedValue = frmsel_Area.Cod_Area
     End If
+    frmsel_Area.Dispose()
   End Sub
   Private Sub MieAttivitàToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MieAttivitàToolStripMenuItem.Click
     Dim frmAttUtente As New SchedaAttivitaUtente_Form
     ' Opens the activity sheet for the logged-in user.
     frmAttUtente.Cod_Utente = objData.User_ID
     frmAttUtente.ShowDialog(Me)
+    frmAttUtente.Dispose()
   End Sub
   Private Sub Attivita_UtenteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Attivita_UtenteToolStripButton.Click
+    If UtentiDataGridView.CurrentRow Is Nothing Then Exit Sub
     Dim frmAttUtente As New SchedaAttivitaUtente_Form
     ' Opens the sheet for the user in the current grid row, whose first cell holds the user code.
     frmAttUtente.Cod_Utente = UtentiDataGridView.CurrentRow.Cells(0).Value
     frmAttUtente.ShowDialog(Me)
+    frmAttUtente.Dispose()
 
   End Sub
   Private Sub SelezionaAttivita_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -56,6 +60,7 @@ Partial Public Class Main_Form
     If frmsel_Attivita.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
       Cod_AttivitaReportComboBox.SelectedValue = frmsel_Attivita.Cod_Attivita
     End If
+    frmsel_Attivita.Dispose()
 
   End Sub
 
@@ -78,6 +83,7 @@ Partial Public Class Main_Form
       Me.PrintDocument.DefaultPageSettings.Margins.Right = frmImpostaStampa.DestroTextBox.Text
       Set_StatusMess("Impostazioni di stampa salvate.")
     End If
+    frmImpostaStampa.Dispose()
 
 
   End Sub
