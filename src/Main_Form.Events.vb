@@ -174,10 +174,14 @@ Partial Public Class Main_Form
                 ' The first column is read as the user ID. If the filter matches no row, Item(0)
                 ' throws.
                 cont_rw.Cod_Utente_Dipendente = CType(usr_view.Item(0).Item(0), Integer)
-                objData.Add_Row_Contatti(cont_rw)
+                Dim cont_ok As Boolean = objData.Add_Row_Contatti(cont_rw)
                 objData.Load_DataSet("UTE2")
                 objData.UtentiBindingSource.MoveLast()
-                Set_StatusMess("Nuovo utente inserito.")
+                If cont_ok Then
+                    Set_StatusMess("Nuovo utente inserito.")
+                Else
+                    Set_StatusMess("Impossibile completare inserimento.")
+                End If
             Else
                 Set_StatusMess("Impossibile completare inserimento.")
                 objData.Load_DataSet("UTE1")
@@ -476,7 +480,7 @@ Partial Public Class Main_Form
                             End If
                         End If
                     Case "Azienda"
-                        str = .Nome_Contatto
+                        If Not .IsNome_ContattoNull Then str = .Nome_Contatto
                 End Select
                 .Intestazione_Contatto = str
             End With
@@ -500,8 +504,7 @@ Partial Public Class Main_Form
             ' The dialog's row goes through Update_Row_Presenze, and then attendance and works are
             ' saved.
             If objData.Update_Row_Presenze(SchedaPresenza_Frm.Presenza_Row) Then
-                objData.Save_Tab_Presenze()
-                If objData.Save_Tab_Lavori() Then
+                If objData.Save_Tab_Presenze() AndAlso objData.Save_Tab_Lavori() Then
                     objData.Load_DataSet("PRE2")
                     ' After reloading, the last attendance row is selected.
                     objData.PresenzeBindingSource.MoveLast()
@@ -526,8 +529,7 @@ Partial Public Class Main_Form
         SchedaPresenza_Frm.objData = objData
         If SchedaPresenza_Frm.ShowDialog(Me) = DialogResult.OK Then
             If objData.Update_Row_Presenze(SchedaPresenza_Frm.Presenza_Row) Then
-                objData.Save_Tab_Presenze()
-                If objData.Save_Tab_Lavori() Then
+                If objData.Save_Tab_Presenze() AndAlso objData.Save_Tab_Lavori() Then
                     Dim position As Integer = objData.PresenzeBindingSource.Position
                     objData.Load_DataSet("PRE2")
                     ' The selection is restored after the reload so the same position stays
