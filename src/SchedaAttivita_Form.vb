@@ -226,8 +226,7 @@ Public Class SchedaAttivita_Form
     End Sub
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
-            popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
@@ -269,17 +268,17 @@ Public Class SchedaAttivita_Form
 
                 ' For the first file a name is built from date, time and user, with no zero
                 ' padding. For example, 5/3/2024 at 9:07:03, user 12, "offer.doc" gives
-                ' "PROPOSTA_53202497312.doc". The last four characters of the source name are kept
-                ' as the extension.
+                ' "PROPOSTA_53202497312.doc". The extension of the source name is kept.
                 If String.IsNullOrEmpty(File_PropostaTextBox.Text) Then
                     'Ancora non è stato selezionato un file, quindi rinomina il file cercnado di seguire una serie di 
                     'regola affinchè sia univoco
                     filedestinazione = "PROPOSTA_" & Now.Date.Day & Now.Date.Month & Now.Date.Year & Now.TimeOfDay.Hours _
-                    & Now.TimeOfDay.Minutes & Now.TimeOfDay.Seconds & objData.User_ID & fileselezionato.Substring(fileselezionato.Length - 4)
+                    & Now.TimeOfDay.Minutes & Now.TimeOfDay.Seconds & objData.User_ID & System.IO.Path.GetExtension(fileselezionato)
                 Else
-                    ' Reusing the current name means the copy overwrites the earlier file, because
-                    ' File.Copy is called with overwrite True.
-                    filedestinazione = File_PropostaTextBox.Text
+                    ' Reusing the current name, with the extension of the chosen file, means the copy
+                    ' overwrites the earlier file of the same type, because File.Copy is called with
+                    ' overwrite True.
+                    filedestinazione = System.IO.Path.ChangeExtension(File_PropostaTextBox.Text, System.IO.Path.GetExtension(fileselezionato))
                 End If
 
                 'Copia il file nelle directory di appoggio
