@@ -67,6 +67,8 @@ Public Class SchedaCliente_Form
         Try
             ' Each check runs only while no earlier one failed, so only the first problem is
             ' reported and focused.
+            Valida_Testo(Sigla_ClienteTextBox)
+            Valida_Testo(Nome_ClienteTextBox)
             Errore = False
             Dim Length As Integer
 
