@@ -76,6 +76,7 @@ Public Class SchedaFesteStandard_Form
             Return True
 
         Catch ex As Exception
+            VBNetUtility.Show_MessageBox("EXC", "SchedaFesteStandard_Form.vb", "Popola_Form", ex)
             Return False
         End Try
 
