@@ -251,8 +251,8 @@ Public Class SchedaPresenza_Form
     Private Sub Imposta_Totali()
         Try
             ' The daily contract hours are the time-of-day part of this Date. They are read for
-            ' objData.User_ID, not for the user chosen in the combo.
-            Dim Tot_Ore_Lavorative As Date = objData.Get_Row_Utenti(objData.User_ID).Ore_Lavorative_Utente
+            ' the user chosen in the combo.
+            Dim Tot_Ore_Lavorative As Date = objData.Get_Row_Utenti(CInt(Me.Cod_UtenteComboBox.SelectedValue)).Ore_Lavorative_Utente
             ' This relies on the current culture reading "0.30" as a time of day of 30 minutes.
             Dim Pausa_Pranzo As Date = CDate("0.30")
             Dim Tot_Ore_Presenza_Mattina As New TimeSpan(Now.Subtract(Now).Ticks)
@@ -265,7 +265,7 @@ Public Class SchedaPresenza_Form
             Dim Is_Festivo As Boolean
 
             ' The day is a holiday when Tab_Festivi has a row for this date and the user's site.
-            Me.View_Festivi.RowFilter = "Data_Festivo = '" & Data_PresenzaDateTimePicker.Value.Date & "' AND Cod_Sede_Festivo = " & objData.Get_Row_Utenti(objData.User_ID).Cod_Sede_Utente
+            Me.View_Festivi.RowFilter = "Data_Festivo = '" & Data_PresenzaDateTimePicker.Value.Date & "' AND Cod_Sede_Festivo = " & objData.Get_Row_Utenti(CInt(Me.Cod_UtenteComboBox.SelectedValue)).Cod_Sede_Utente
             If View_Festivi.Count = 0 Then
                 Is_Festivo = False
             Else
