@@ -99,7 +99,7 @@ Public Class SchedaPresenzeUtente_Form
             IsOpen_Lavori_Presenze_Navigator = False
             ' Only Panel2MinSize is left below the splitter, which is the height of the header
             ' strip, so only the title and the resize button stay visible.
-            Me.Scheda_PresenzeSplitContainer.SplitterDistance = Scheda_PresenzeSplitContainer.Height - Scheda_PresenzeSplitContainer.Panel2MinSize
+            Me.Scheda_PresenzeSplitContainer.SplitterDistance = Scheda_PresenzeSplitContainer.Height - Scheda_PresenzeSplitContainer.Panel2MinSize - Scheda_PresenzeSplitContainer.SplitterWidth
 
             Resize_Lavori_PresenzeToolStripButton.ToolTipText = "Espandi"
             Resize_Lavori_PresenzeToolStripButton.Image = My.Resources.Open
@@ -136,8 +136,7 @@ Public Class SchedaPresenzeUtente_Form
         If SchedaPresenza_Frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If objData.Update_Row_Presenze(SchedaPresenza_Frm.Presenza_Row) Then
 
-                objData.Save_Tab_Presenze()
-                If objData.Save_Tab_Lavori() Then
+                If objData.Save_Tab_Presenze() AndAlso objData.Save_Tab_Lavori() Then
                     objData.Load_DataSet("PRE2")
                     objData.PresenzeBindingSource.MoveLast()
                     Set_StatusMess("Cartellino timbrato.")
@@ -166,8 +165,7 @@ Public Class SchedaPresenzeUtente_Form
         If SchedaPresenza_Frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If objData.Update_Row_Presenze(SchedaPresenza_Frm.Presenza_Row) Then
 
-                objData.Save_Tab_Presenze()
-                If objData.Save_Tab_Lavori() Then
+                If objData.Save_Tab_Presenze() AndAlso objData.Save_Tab_Lavori() Then
                     ' The position is kept across the reload so the same day stays selected.
                     Pos = objData.PresenzeBindingSource.Position
                     objData.Load_DataSet("PRE2")
