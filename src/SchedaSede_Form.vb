@@ -30,6 +30,7 @@ Public Class SchedaSede_Form
                 ' Binding the data source selects the first province, so the selection is cleared
                 ' here to make the user choose one, which Valida_Form checks.
                 Sigla_Provincia_SedeComboBox.SelectedIndex = -1
+                Popola_Form = True
                 Exit Function
             Else
                 Modality = "UPD"
@@ -138,8 +139,7 @@ Public Class SchedaSede_Form
 #Region "Bottom_Form"
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
-            Call popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
