@@ -349,9 +349,11 @@ Public Class SchedaUtente_Form
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() = True Then
-            popola_Utente()
-            popola_Contatto()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If popola_Utente() = False OrElse popola_Contatto() = False Then
+                Me.DialogResult = Windows.Forms.DialogResult.None
+            Else
+                Me.DialogResult = Windows.Forms.DialogResult.OK
+            End If
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
