@@ -71,6 +71,7 @@ Public Class SelezionaAttivita_Form
         ' title and OK state are therefore set by hand below for the initial row.
         Current_BS = objdata.AttivitaBindingSource
         Call Imposta_Attivita()
+        Call Set_Attivita_Navigator()
 
         ' OK is enabled only while the list has rows.
         If Current_BS.Count > 0 Then
@@ -415,6 +416,8 @@ Public Class SelezionaAttivita_Form
         End If
 
         Filtro.Set_Filtro(Scheda, objdata.AttivitaBindingSource)
+
+        Call Set_Attivita_Navigator()
 
     End Sub
 
