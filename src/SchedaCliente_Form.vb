@@ -145,8 +145,7 @@ Public Class SchedaCliente_Form
 
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
-            Me.popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If Me.popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If

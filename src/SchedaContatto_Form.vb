@@ -215,8 +215,7 @@ Public Class SchedaContatto_Form
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then ' Se la validaziane riesce, popola la riga, altrimenti annulla il click sul bottone 
             'Popola la Row con i dati della form
-            popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If

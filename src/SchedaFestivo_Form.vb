@@ -130,8 +130,7 @@ Public Class SchedaFestivo_Form
     End Sub
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
-            popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If

@@ -149,8 +149,7 @@ Public Class SchedaLavoro_Form
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Me.Valida_Form Then
-            Me.popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If Me.popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If

@@ -241,8 +241,7 @@ Public Class SchedaPresenza_Form
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() Then
-            popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If

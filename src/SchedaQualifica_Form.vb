@@ -125,8 +125,7 @@ Public Class SchedaQualifica_Form
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
 
         If Valida_Form() Then
-            popola_Row()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If popola_Row() Then Me.DialogResult = Windows.Forms.DialogResult.OK
 
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
