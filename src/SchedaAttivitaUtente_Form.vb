@@ -579,5 +579,6 @@ Public Class SchedaAttivitaUtente_Form
             ' value only has an effect while "Tutte le aree" is unchecked.
             Filtro_AreaComboBox.SelectedValue = SelezionaArea_Form.Cod_Area
         End If
+        SelezionaArea_Form.Dispose()
     End Sub
 End Class

@@ -368,6 +368,7 @@ Public Class SchedaAttivita_Form
             ' The client always follows the chosen area through its parent client row.
             ClienteComboBox.SelectedValue = objData.Get_Row_Aree(form.Cod_Area).Tab_ClientiRow.ID_Cliente
         End If
+        form.Dispose()
     End Sub
 #End Region
 #End Region

@@ -222,5 +222,6 @@ Public Class SchedaLavoro_Form
         If result = Windows.Forms.DialogResult.OK Then
             Me.Cod_AttivitaComboBox.SelectedValue = f.Cod_Attivita
         End If
+        f.Dispose()
     End Sub
 End Class
