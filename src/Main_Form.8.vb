@@ -301,7 +301,7 @@ Partial Public Class Main_Form
             ' IsOpen is the panel's current state, so each call toggles it. Open means the panel
             ' is shrunk until the bottom pane is at Panel2MinSize. Closed means it reopens with
             ' the splitter at 60% of the height.
-            Scheda_PresenzeSplitContainer.SplitterDistance = Scheda_PresenzeSplitContainer.Height - Scheda_PresenzeSplitContainer.Panel2MinSize
+            Scheda_PresenzeSplitContainer.SplitterDistance = Scheda_PresenzeSplitContainer.Height - Scheda_PresenzeSplitContainer.Panel2MinSize - Scheda_PresenzeSplitContainer.SplitterWidth
             'Imposta ToolTip
             Resize_Lavori_PresenzeToolStripButton.ToolTipText = "Espandi"
             'Imposta immagine
@@ -328,7 +328,7 @@ Partial Public Class Main_Form
         If IsOpen Then
             Scheda_AttivitaSplitContainer.SplitterDistance = 350
             IsOpen_Lavori_Attivita_Navigator = False
-            Scheda_AttivitaSplitContainer.SplitterDistance = Scheda_AttivitaSplitContainer.Height - Scheda_AttivitaSplitContainer.Panel2MinSize
+            Scheda_AttivitaSplitContainer.SplitterDistance = Scheda_AttivitaSplitContainer.Height - Scheda_AttivitaSplitContainer.Panel2MinSize - Scheda_AttivitaSplitContainer.SplitterWidth
             'Imposta ToolTip
             Resize_LavoriAttivitaToolStripButton.ToolTipText = "Espandi"
             'Imposta immagine
@@ -354,7 +354,7 @@ Partial Public Class Main_Form
         If IsOpen Then
             Scheda_SediSplitContainer.SplitterDistance = 350
             IsOpen_Utenti_Sede_Navigator = False
-            Scheda_SediSplitContainer.SplitterDistance = Scheda_SediSplitContainer.Height - Scheda_SediSplitContainer.Panel2MinSize
+            Scheda_SediSplitContainer.SplitterDistance = Scheda_SediSplitContainer.Height - Scheda_SediSplitContainer.Panel2MinSize - Scheda_SediSplitContainer.SplitterWidth
             'Imposta ToolTip
             Resize_Utenti_SedeToolStripButton.ToolTipText = "Espandi"
             'Imposta immagine
@@ -379,7 +379,7 @@ Partial Public Class Main_Form
         If IsOpen Then
             Scheda_ClientiSplitContainer.SplitterDistance = 350
             IsOpen_Aree_Cliente_Navigator = False
-            Scheda_ClientiSplitContainer.SplitterDistance = Scheda_ClientiSplitContainer.Height - Scheda_ClientiSplitContainer.Panel2MinSize
+            Scheda_ClientiSplitContainer.SplitterDistance = Scheda_ClientiSplitContainer.Height - Scheda_ClientiSplitContainer.Panel2MinSize - Scheda_ClientiSplitContainer.SplitterWidth
             'Imposta ToolTip
             Resize_Aree_ClienteToolStripButton.ToolTipText = "Espandi"
             'Imposta immagine
@@ -404,7 +404,7 @@ Partial Public Class Main_Form
         If IsOpen Then
             Scheda_UtentiSplitContainer.SplitterDistance = 350
             IsOpen_Lavori_Utente_Navigator = False
-            Scheda_UtentiSplitContainer.SplitterDistance = Scheda_UtentiSplitContainer.Height - Scheda_UtentiSplitContainer.Panel2MinSize
+            Scheda_UtentiSplitContainer.SplitterDistance = Scheda_UtentiSplitContainer.Height - Scheda_UtentiSplitContainer.Panel2MinSize - Scheda_UtentiSplitContainer.SplitterWidth
             'Imposta ToolTip
             Resize_Lavori_UtenteToolStripButton.ToolTipText = "Espandi"
             'Imposta immagine

@@ -171,7 +171,7 @@ Public Class SchedaAttivitaUtente_Form
             IsOpen_Lavori_Attivita_Navigator = False
             ' Leaves only Panel2MinSize, 27 pixels, for the lower panel, which is just the header
             ' strip.
-            Me.Scheda_AttivitaSplitContainer.SplitterDistance = Scheda_AttivitaSplitContainer.Height - Me.Scheda_AttivitaSplitContainer.Panel2MinSize
+            Me.Scheda_AttivitaSplitContainer.SplitterDistance = Scheda_AttivitaSplitContainer.Height - Me.Scheda_AttivitaSplitContainer.Panel2MinSize - Scheda_AttivitaSplitContainer.SplitterWidth
             Resize_LavoriAttivitaToolStripButton.ToolTipText = "Espandi"
             Resize_LavoriAttivitaToolStripButton.Image = My.Resources.Open
         Else
