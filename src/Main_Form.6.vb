@@ -165,12 +165,12 @@ Partial Public Class Main_Form
             End If
 
             ''#Totale Ore Giornaliere ( Valore Standard )
-            Dim tot_mattina As TimeSpan = Now.Subtract(Now)
-            Dim tot_pomeriggio As TimeSpan = Now.Subtract(Now)
-            Dim tot_tempo As TimeSpan = Now.Subtract(Now)
-            Dim ore_straord_ord As TimeSpan = Now.Subtract(Now)
-            Dim ore_straord_fes As TimeSpan = Now.Subtract(Now)
-            Dim ore_permessi As TimeSpan = Now.Subtract(Now)
+            Dim tot_mattina As TimeSpan = TimeSpan.Zero
+            Dim tot_pomeriggio As TimeSpan = TimeSpan.Zero
+            Dim tot_tempo As TimeSpan = TimeSpan.Zero
+            Dim ore_straord_ord As TimeSpan = TimeSpan.Zero
+            Dim ore_straord_fes As TimeSpan = TimeSpan.Zero
+            Dim ore_permessi As TimeSpan = TimeSpan.Zero
 
             ''#MATTINA
             If Not (String.IsNullOrEmpty(dr.Cells("Entrata_MattinaColumn").Value.ToString) Or String.IsNullOrEmpty(dr.Cells("Uscita_MattinaColumn").Value.ToString)) Then

@@ -254,12 +254,12 @@ Public Class SchedaPresenza_Form
             Dim Tot_Ore_Lavorative As Date = objData.Get_Row_Utenti(CInt(Me.Cod_UtenteComboBox.SelectedValue)).Ore_Lavorative_Utente
             ' This relies on the current culture reading "0.30" as a time of day of 30 minutes.
             Dim Pausa_Pranzo As Date = CDate("0.30")
-            Dim Tot_Ore_Presenza_Mattina As New TimeSpan(Now.Subtract(Now).Ticks)
-            Dim Tot_Ore_Presenza_Ordinario As New TimeSpan(Now.Subtract(Now).Ticks)
-            Dim Tot_Ore_Lavorate As New TimeSpan(Now.Subtract(Now).Ticks)
-            Dim Straord_Ord As New TimeSpan(Now.Subtract(Now).Ticks)
-            Dim Straord_Fes As New TimeSpan(Now.Subtract(Now).Ticks)
-            Dim Ore_Permesso As New TimeSpan(Now.Subtract(Now).Ticks)
+            Dim Tot_Ore_Presenza_Mattina As TimeSpan = TimeSpan.Zero
+            Dim Tot_Ore_Presenza_Ordinario As TimeSpan = TimeSpan.Zero
+            Dim Tot_Ore_Lavorate As TimeSpan = TimeSpan.Zero
+            Dim Straord_Ord As TimeSpan = TimeSpan.Zero
+            Dim Straord_Fes As TimeSpan = TimeSpan.Zero
+            Dim Ore_Permesso As TimeSpan = TimeSpan.Zero
 
             Dim Is_Festivo As Boolean
 
@@ -341,7 +341,7 @@ Public Class SchedaPresenza_Form
         Try
             Dim Row_Index As Integer = 0
             Dim Tempo_Riga_Lavoro As TimeSpan
-            Tot_Tempo_Lavori = Now.Subtract(Now)
+            Tot_Tempo_Lavori = TimeSpan.Zero
             For Row_Index = 0 To Lavori_PresenzeDataGridView.RowCount - 1
                 ' Only the time-of-day part of each Tempo_Lavoro value is summed. A value CDate
                 ' cannot convert ends the loop in the Catch, and the labels below still show the

@@ -341,15 +341,15 @@ Public Class SchedaPresenzeUtente_Form
             End If
 
             'azzero delle variabili al calcolo del totale ore e dello straordinario
-            DurataMattino = Now.Subtract(Now)
-            DurataPomeriggio = Now.Subtract(Now)
-            DurataTotale = Now.Subtract(Now)
+            DurataMattino = TimeSpan.Zero
+            DurataPomeriggio = TimeSpan.Zero
+            DurataTotale = TimeSpan.Zero
 
             ' Reset on every row because overtime and permit are assigned only under conditions
             ' and would otherwise carry over from the previous day.
-            StraordinariOrdinari = Now.Subtract(Now)
-            StraordinariFestivi = Now.Subtract(Now)
-            Permesso = Now.Subtract(Now)
+            StraordinariOrdinari = TimeSpan.Zero
+            StraordinariFestivi = TimeSpan.Zero
+            Permesso = TimeSpan.Zero
 
             'Calcolo della differenza di orario tra due valori di cella convertiti in Date
             If Not (String.IsNullOrEmpty(R.Cells("Entrata_MattinaColumn").Value.ToString) Or String.IsNullOrEmpty(R.Cells("Uscita_MattinaColumn").Value.ToString)) Then
