@@ -676,11 +676,13 @@ Partial Public Class Main_Form
             DirectCast(AreaSviluppoXpTaskBox, Control).Height = 130
         End If
         Filtro.Set_Filtro(Scheda, objData.AttivitaBindingSource)
+        Set_Attivita_Navigator()
     End Sub
 
     Private Sub Filtro_AreaComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Filtro_AreaComboBox.SelectedIndexChanged
         Filtro.Set_Cod_Area(Scheda, CInt(Filtro_AreaComboBox.SelectedValue))
         Filtro.Set_Filtro(Scheda, objData.AttivitaBindingSource)
+        Set_Attivita_Navigator()
     End Sub
 
 
