@@ -45,7 +45,7 @@ Public Class SchedaContatto_Form
                         ' hidden.
                         Tipo_ContattoComboBox.SelectedItem = .Tipo_Contatto
                     End If
-                    Nome_ContattoTextBox.Text = .Nome_Contatto
+                    If Not .IsNome_ContattoNull Then Nome_ContattoTextBox.Text = .Nome_Contatto
                     If Not .IsCognome_ContattoNull Then
                         Cognome_ContattoTextBox.Text = .Cognome_Contatto
                     End If
