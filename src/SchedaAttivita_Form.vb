@@ -46,7 +46,7 @@ Public Class SchedaAttivita_Form
                 ClienteComboBox.SelectedIndex = -1
                 Stato_AttivitaComboBox.SelectedIndex = -1
                 File_PropostaTextBox.ReadOnly = True
-                Exit Function
+                Return True
             End If
 
             Modality = "UPD"
