@@ -118,14 +118,19 @@ Partial Public Class Main_Form
             ' place.
             If objData.Update_Row_Utenti(SchedaUtente_Frm.Utente_Row) Then
                 'Contatto
+                Dim cont_ok As Boolean
                 If SchedaUtente_Frm.Contatto_Row.IsCod_Utente_DipendenteNull Then
                     SchedaUtente_Frm.Contatto_Row.Cod_Utente_Dipendente = objData.User_ID
-                    objData.Add_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
+                    cont_ok = objData.Add_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
                 Else
-                    objData.Update_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
+                    cont_ok = objData.Update_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
                 End If
 
-                VBNetUtility.Set_StatusMess("Profilo personale modificato.")
+                If cont_ok Then
+                    VBNetUtility.Set_StatusMess("Profilo personale modificato.")
+                Else
+                    VBNetUtility.Set_StatusMess("Impossibile completare modifica.")
+                End If
             Else
                 VBNetUtility.Set_StatusMess("Impossibile completare modifica.")
                 ' On a failed user update the UTE1 data is reloaded, so the edits the dialog made

@@ -209,16 +209,21 @@ Partial Public Class Main_Form
                 ' A null Cod_Utente_Dipendente marks a contact not yet linked to any user. It is
                 ' linked to the selected user and added; otherwise the existing contact is
                 ' updated.
+                Dim cont_ok As Boolean
                 If SchedaUtente_Frm.Contatto_Row.IsCod_Utente_DipendenteNull Then
                     SchedaUtente_Frm.Contatto_Row.Cod_Utente_Dipendente = CType(UtentiDataGridView.CurrentRow.Cells(0).Value, Integer)
-                    objData.Add_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
+                    cont_ok = objData.Add_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
                 Else
-                    objData.Update_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
+                    cont_ok = objData.Update_Row_Contatti(SchedaUtente_Frm.Contatto_Row)
                 End If
                 Dim position As Integer = objData.UtentiBindingSource.Position
                 objData.Load_DataSet("UTE2")
                 objData.UtentiBindingSource.Position = position
-                Set_StatusMess("Utente modificato.")
+                If cont_ok Then
+                    Set_StatusMess("Utente modificato.")
+                Else
+                    Set_StatusMess("Impossibile completare modifica.")
+                End If
             Else
                 Set_StatusMess("Impossibile completare modifica.")
                 objData.Load_DataSet("UTE1")
