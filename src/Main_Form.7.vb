@@ -402,157 +402,156 @@ Partial Public Class Main_Form
     Public Sub Stampa_ReportAttivitaDettaglioUtente(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         If IsNothing(Row_Attivita) Then Exit Sub
 
-        Dim Font_Normale_Bold As New Font("Arial", 8, FontStyle.Bold)
-        Dim Font_Title_bold As New Font("Arial", 10, FontStyle.Bold)
-        Dim Font_Grande As New Font("Arial", 14, FontStyle.Bold)
-        Dim Fmt_Cella As New StringFormat(StringFormatFlags.NoWrap) With {.Trimming = StringTrimming.EllipsisCharacter}
-        Dim Altezza_Riga As Integer = 20
-        Dim Fine_Pagina As Integer = e.MarginBounds.Bottom - 40
-        ' Left edges of the columns Data, Lavoro, Descrizione and Tempo.
-        Dim Colonne() As Integer = {0, 80, 260, 0}
+        Using Font_Normale_Bold As New Font("Arial", 8, FontStyle.Bold), Font_Title_bold As New Font("Arial", 10, FontStyle.Bold), Font_Grande As New Font("Arial", 14, FontStyle.Bold)
+            Dim Fmt_Cella As New StringFormat(StringFormatFlags.NoWrap) With {.Trimming = StringTrimming.EllipsisCharacter}
+            Dim Altezza_Riga As Integer = 20
+            Dim Fine_Pagina As Integer = e.MarginBounds.Bottom - 40
+            ' Left edges of the columns Data, Lavoro, Descrizione and Tempo.
+            Dim Colonne() As Integer = {0, 80, 260, 0}
 
-        Dimensione.X = e.MarginBounds.Width - 20
-        Point_Cursore.X = (e.MarginBounds.Width - Dimensione.X) / 2
-        Point_Cursore.Y = 80
-        Colonne(3) = Dimensione.X - 70
+            Dimensione.X = e.MarginBounds.Width - 20
+            Point_Cursore.X = (e.MarginBounds.Width - Dimensione.X) / 2
+            Point_Cursore.Y = 80
+            Colonne(3) = Dimensione.X - 70
 
-        e.Graphics.DrawString("Pagina " & PageNumber, Font_Normale_Bold, Brushes.Black, Point_Cursore.X + Dimensione.X - 60, e.MarginBounds.Bottom - Font_Normale_Bold.Height)
+            e.Graphics.DrawString("Pagina " & PageNumber, Font_Normale_Bold, Brushes.Black, Point_Cursore.X + Dimensione.X - 60, e.MarginBounds.Bottom - Font_Normale_Bold.Height)
 
-        If PageStep = 0 Then
-            'SCHEDA ATTIVITA
-            Point_Cursore.Y += 40
-            Stampa_Striscia(e, My.Resources.menu_header_c1, My.Resources.menu_header_c2, My.Resources.menu_header_c3, Point_Cursore.Y - My.Resources.menu_header_c3.Height)
-            e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, 100)
-            e.Graphics.DrawString(Row_Attivita("Nome_Attivita").ToString, Font_Grande, Brushes.Red, New RectangleF(Point_Cursore.X + 10, Point_Cursore.Y + 5, Dimensione.X - 20, 25), Fmt_Cella)
+            If PageStep = 0 Then
+                'SCHEDA ATTIVITA
+                Point_Cursore.Y += 40
+                Stampa_Striscia(e, My.Resources.menu_header_c1, My.Resources.menu_header_c2, My.Resources.menu_header_c3, Point_Cursore.Y - My.Resources.menu_header_c3.Height)
+                e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, 100)
+                e.Graphics.DrawString(Row_Attivita("Nome_Attivita").ToString, Font_Grande, Brushes.Red, New RectangleF(Point_Cursore.X + 10, Point_Cursore.Y + 5, Dimensione.X - 20, 25), Fmt_Cella)
 
-            Dim Area As String = String.Empty
-            Dim Cliente As String = String.Empty
-            If Not IsNothing(Row_Attivita.Tab_AreeRow) Then
-                Area = Row_Attivita.Tab_AreeRow.Nome_Area
-                If Not IsNothing(Row_Attivita.Tab_AreeRow.Tab_ClientiRow) Then Cliente = Row_Attivita.Tab_AreeRow.Tab_ClientiRow.Nome_Cliente
+                Dim Area As String = String.Empty
+                Dim Cliente As String = String.Empty
+                If Not IsNothing(Row_Attivita.Tab_AreeRow) Then
+                    Area = Row_Attivita.Tab_AreeRow.Nome_Area
+                    If Not IsNothing(Row_Attivita.Tab_AreeRow.Tab_ClientiRow) Then Cliente = Row_Attivita.Tab_AreeRow.Tab_ClientiRow.Nome_Cliente
+                End If
+                Dim Data_Attivita As String = String.Empty
+                If Not Row_Attivita.IsData_AttivitaNull Then Data_Attivita = Row_Attivita.Data_Attivita.ToShortDateString
+                Dim Accettata As String = "No"
+                If Not Row_Attivita.IsAccetta_AttivitaNull AndAlso Row_Attivita.Accetta_Attivita Then Accettata = "Sì"
+
+                Dim Etichette() As String = {"Data:", "Area:", "Cliente:", "Stato:", "Accettata:", "Giorni stimati:"}
+                Dim Valori() As String = {Data_Attivita, Area, Cliente, Row_Attivita("Stato_Attivita").ToString, Accettata, Row_Attivita("Ngg_Stimati_Attivita").ToString}
+                For i = 0 To Etichette.Length - 1
+                    Dim x As Integer = Point_Cursore.X + 10 + (i \ 3) * (Dimensione.X \ 2)
+                    Dim y As Integer = Point_Cursore.Y + 35 + (i Mod 3) * Altezza_Riga
+                    e.Graphics.DrawString(Etichette(i), Font_Title_bold, Brushes.DarkBlue, x, y)
+                    e.Graphics.DrawString(Valori(i), CarattereStampa, Brushes.DarkBlue, New RectangleF(x + 110, y + 2, Dimensione.X \ 2 - 130, Altezza_Riga), Fmt_Cella)
+                Next i
+                Point_Cursore.Y += 100
+                Stampa_Striscia(e, My.Resources.menu_foot_c1, My.Resources.menu_foot_c2, My.Resources.menu_foot_c3, Point_Cursore.Y + 1)
+                Point_Cursore.Y += My.Resources.menu_foot_c3.Height + 20
+
+                e.Graphics.DrawString("Descrizione", Font_Title_bold, Brushes.DarkBlue, Point_Cursore.X, Point_Cursore.Y)
+                Point_Cursore.Y += Altezza_Riga
+                m_testo = Row_Attivita("Descrizione_Attivita").ToString
+                PageStep = 1
             End If
-            Dim Data_Attivita As String = String.Empty
-            If Not Row_Attivita.IsData_AttivitaNull Then Data_Attivita = Row_Attivita.Data_Attivita.ToShortDateString
-            Dim Accettata As String = "No"
-            If Not Row_Attivita.IsAccetta_AttivitaNull AndAlso Row_Attivita.Accetta_Attivita Then Accettata = "Sì"
 
-            Dim Etichette() As String = {"Data:", "Area:", "Cliente:", "Stato:", "Accettata:", "Giorni stimati:"}
-            Dim Valori() As String = {Data_Attivita, Area, Cliente, Row_Attivita("Stato_Attivita").ToString, Accettata, Row_Attivita("Ngg_Stimati_Attivita").ToString}
-            For i = 0 To Etichette.Length - 1
-                Dim x As Integer = Point_Cursore.X + 10 + (i \ 3) * (Dimensione.X \ 2)
-                Dim y As Integer = Point_Cursore.Y + 35 + (i Mod 3) * Altezza_Riga
-                e.Graphics.DrawString(Etichette(i), Font_Title_bold, Brushes.DarkBlue, x, y)
-                e.Graphics.DrawString(Valori(i), CarattereStampa, Brushes.DarkBlue, New RectangleF(x + 110, y + 2, Dimensione.X \ 2 - 130, Altezza_Riga), Fmt_Cella)
-            Next i
-            Point_Cursore.Y += 100
-            Stampa_Striscia(e, My.Resources.menu_foot_c1, My.Resources.menu_foot_c2, My.Resources.menu_foot_c3, Point_Cursore.Y + 1)
-            Point_Cursore.Y += My.Resources.menu_foot_c3.Height + 20
+            If PageStep = 1 Then
+                'DESCRIZIONE, a capo entro la pagina
+                rectPrintingArea = New RectangleF(Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Fine_Pagina - Point_Cursore.Y)
+                e.Graphics.MeasureString(m_testo, CarattereStampa, rectPrintingArea.Size, Fmt, NumeroCaratteriInseriti, NumeroLineeInserite)
+                e.Graphics.DrawString(m_testo.Substring(0, NumeroCaratteriInseriti), CarattereStampa, Brushes.Black, rectPrintingArea, Fmt)
+                m_testo = m_testo.Substring(NumeroCaratteriInseriti)
+                Point_Cursore.Y += CInt(NumeroLineeInserite * CarattereStampa.GetHeight(e.Graphics)) + 40
+                If m_testo.Length > 0 Then
+                    e.HasMorePages = True
+                    PageNumber += 1
+                    Exit Sub
+                End If
+                PageStep = 2
+            End If
 
-            e.Graphics.DrawString("Descrizione", Font_Title_bold, Brushes.DarkBlue, Point_Cursore.X, Point_Cursore.Y)
+            'TABELLA DEI LAVORI PER UTENTE
+            Stampa_Striscia(e, My.Resources.table_header_c1, My.Resources.table_header_c2, My.Resources.table_header_c3, Point_Cursore.Y - My.Resources.table_header_c3.Height)
+            e.Graphics.FillRectangle(Brushes.LightYellow, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
+            e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
+            Dim Titoli() As String = {"Data", "Lavoro", "Descrizione", "Tempo"}
+            For Indice_Titolo As Integer = 0 To Titoli.Length - 1
+                e.Graphics.DrawString(Titoli(Indice_Titolo), Font_Normale_Bold, Brushes.Black, Point_Cursore.X + Colonne(Indice_Titolo) + 5, Point_Cursore.Y + 4)
+            Next Indice_Titolo
             Point_Cursore.Y += Altezza_Riga
-            m_testo = Row_Attivita("Descrizione_Attivita").ToString
-            PageStep = 1
-        End If
 
-        If PageStep = 1 Then
-            'DESCRIZIONE, a capo entro la pagina
-            rectPrintingArea = New RectangleF(Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Fine_Pagina - Point_Cursore.Y)
-            e.Graphics.MeasureString(m_testo, CarattereStampa, rectPrintingArea.Size, Fmt, NumeroCaratteriInseriti, NumeroLineeInserite)
-            e.Graphics.DrawString(m_testo.Substring(0, NumeroCaratteriInseriti), CarattereStampa, Brushes.Black, rectPrintingArea, Fmt)
-            m_testo = m_testo.Substring(NumeroCaratteriInseriti)
-            Point_Cursore.Y += CInt(NumeroLineeInserite * CarattereStampa.GetHeight(e.Graphics)) + 40
-            If m_testo.Length > 0 Then
+            For i = i_save To Num_Utenti - 1
+                Dim Row_Utente As DBBellanorDataSet.Tab_UtentiRow = View_Utenti(i).Row
+                ID_Utente = Row_Utente.ID_Utente
+                View_Lavori.RowFilter = "Cod_Attivita = " & CStr(ID_Attivita) & " AND Cod_Utente = " & CStr(ID_Utente)
+                View_Lavori.Sort = "Data_Lavoro"
+                Num_Lavori_Utente = View_Lavori.Count
+                If Num_Lavori_Utente = 0 Then Continue For
+
+                If j_save = 0 Then
+                    ' A user's name is not left alone at the bottom of a page.
+                    If Point_Cursore.Y + 2 * Altezza_Riga > Fine_Pagina Then
+                        i_save = i
+                        e.HasMorePages = True
+                        PageNumber += 1
+                        Exit Sub
+                    End If
+                    Tot_Tempo_Utente = TimeSpan.Zero
+                    For Each Row_Lavoro As DataRowView In View_Lavori
+                        If Not IsDBNull(Row_Lavoro("Tempo_Lavoro")) Then Tot_Tempo_Utente = Tot_Tempo_Utente.Add(CDate(Row_Lavoro("Tempo_Lavoro")).TimeOfDay)
+                    Next
+                    Tot_Tempo = Tot_Tempo.Add(Tot_Tempo_Utente)
+
+                    e.Graphics.FillRectangle(Brushes.Lavender, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
+                    e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
+                    e.Graphics.DrawString(Row_Utente.Cognome_Utente & " " & Row_Utente.Nome_Utente & "  (" & Num_Lavori_Utente & " lavori)", Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + 5, Point_Cursore.Y + 4)
+                    If Not ReportStampa_Analitico Then
+                        e.Graphics.DrawString(Get_Time_From_Minuti(CInt(Tot_Tempo_Utente.TotalMinutes)), Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(3) + 5, Point_Cursore.Y + 4)
+                    End If
+                    Point_Cursore.Y += Altezza_Riga
+                    If Not ReportStampa_Analitico Then Continue For
+                End If
+
+                For j = j_save To Num_Lavori_Utente - 1
+                    If Point_Cursore.Y + Altezza_Riga > Fine_Pagina Then
+                        i_save = i
+                        j_save = j
+                        e.HasMorePages = True
+                        PageNumber += 1
+                        Exit Sub
+                    End If
+                    Dim Row_Lavoro As DataRowView = View_Lavori(j)
+                    Dim Celle() As String = {String.Empty, Row_Lavoro("Nome_Lavoro").ToString, Row_Lavoro("Descrizione_Lavoro").ToString, String.Empty}
+                    If Not IsDBNull(Row_Lavoro("Data_Lavoro")) Then Celle(0) = CDate(Row_Lavoro("Data_Lavoro")).ToShortDateString
+                    If Not IsDBNull(Row_Lavoro("Tempo_Lavoro")) Then Celle(3) = Get_Time_From_Minuti(CInt(CDate(Row_Lavoro("Tempo_Lavoro")).TimeOfDay.TotalMinutes))
+                    e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
+                    For Indice_Colonna As Integer = 0 To Celle.Length - 1
+                        Dim Fine_Colonna As Integer = Dimensione.X
+                        If Indice_Colonna < Celle.Length - 1 Then Fine_Colonna = Colonne(Indice_Colonna + 1)
+                        e.Graphics.DrawString(Celle(Indice_Colonna), CarattereStampa, Brushes.Black, New RectangleF(Point_Cursore.X + Colonne(Indice_Colonna) + 5, Point_Cursore.Y + 4, Fine_Colonna - Colonne(Indice_Colonna) - 10, Altezza_Riga - 4), Fmt_Cella)
+                    Next Indice_Colonna
+                    Point_Cursore.Y += Altezza_Riga
+                Next j
+                j_save = 0
+
+                e.Graphics.DrawString("Totale utente", Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(2) + 5, Point_Cursore.Y + 4)
+                e.Graphics.DrawString(Get_Time_From_Minuti(CInt(Tot_Tempo_Utente.TotalMinutes)), Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(3) + 5, Point_Cursore.Y + 4)
+                Point_Cursore.Y += Altezza_Riga
+            Next i
+
+            'TOTALE ATTIVITA
+            If Point_Cursore.Y + 2 * Altezza_Riga > Fine_Pagina Then
+                i_save = Num_Utenti
                 e.HasMorePages = True
                 PageNumber += 1
                 Exit Sub
             End If
-            PageStep = 2
-        End If
+            Stampa_Striscia(e, My.Resources.table_foot_c1, My.Resources.table_foot_c2, My.Resources.table_foot_c3, Point_Cursore.Y + 1)
+            Point_Cursore.Y += My.Resources.table_foot_c3.Height + 10
+            e.Graphics.FillRectangle(Brushes.LightYellow, Point_Cursore.X + Colonne(2), Point_Cursore.Y, Dimensione.X - Colonne(2), Altezza_Riga)
+            e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X + Colonne(2), Point_Cursore.Y, Dimensione.X - Colonne(2), Altezza_Riga)
+            e.Graphics.DrawString("Totale attività", Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(2) + 5, Point_Cursore.Y + 4)
+            e.Graphics.DrawString(Get_Time_From_Minuti(CInt(Tot_Tempo.TotalMinutes)), Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(3) + 5, Point_Cursore.Y + 4)
 
-        'TABELLA DEI LAVORI PER UTENTE
-        Stampa_Striscia(e, My.Resources.table_header_c1, My.Resources.table_header_c2, My.Resources.table_header_c3, Point_Cursore.Y - My.Resources.table_header_c3.Height)
-        e.Graphics.FillRectangle(Brushes.LightYellow, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
-        e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
-        Dim Titoli() As String = {"Data", "Lavoro", "Descrizione", "Tempo"}
-        For Indice_Titolo As Integer = 0 To Titoli.Length - 1
-            e.Graphics.DrawString(Titoli(Indice_Titolo), Font_Normale_Bold, Brushes.Black, Point_Cursore.X + Colonne(Indice_Titolo) + 5, Point_Cursore.Y + 4)
-        Next Indice_Titolo
-        Point_Cursore.Y += Altezza_Riga
-
-        For i = i_save To Num_Utenti - 1
-            Dim Row_Utente As DBBellanorDataSet.Tab_UtentiRow = View_Utenti(i).Row
-            ID_Utente = Row_Utente.ID_Utente
-            View_Lavori.RowFilter = "Cod_Attivita = " & CStr(ID_Attivita) & " AND Cod_Utente = " & CStr(ID_Utente)
-            View_Lavori.Sort = "Data_Lavoro"
-            Num_Lavori_Utente = View_Lavori.Count
-            If Num_Lavori_Utente = 0 Then Continue For
-
-            If j_save = 0 Then
-                ' A user's name is not left alone at the bottom of a page.
-                If Point_Cursore.Y + 2 * Altezza_Riga > Fine_Pagina Then
-                    i_save = i
-                    e.HasMorePages = True
-                    PageNumber += 1
-                    Exit Sub
-                End If
-                Tot_Tempo_Utente = TimeSpan.Zero
-                For Each Row_Lavoro As DataRowView In View_Lavori
-                    If Not IsDBNull(Row_Lavoro("Tempo_Lavoro")) Then Tot_Tempo_Utente = Tot_Tempo_Utente.Add(CDate(Row_Lavoro("Tempo_Lavoro")).TimeOfDay)
-                Next
-                Tot_Tempo = Tot_Tempo.Add(Tot_Tempo_Utente)
-
-                e.Graphics.FillRectangle(Brushes.Lavender, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
-                e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
-                e.Graphics.DrawString(Row_Utente.Cognome_Utente & " " & Row_Utente.Nome_Utente & "  (" & Num_Lavori_Utente & " lavori)", Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + 5, Point_Cursore.Y + 4)
-                If Not ReportStampa_Analitico Then
-                    e.Graphics.DrawString(Get_Time_From_Minuti(CInt(Tot_Tempo_Utente.TotalMinutes)), Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(3) + 5, Point_Cursore.Y + 4)
-                End If
-                Point_Cursore.Y += Altezza_Riga
-                If Not ReportStampa_Analitico Then Continue For
-            End If
-
-            For j = j_save To Num_Lavori_Utente - 1
-                If Point_Cursore.Y + Altezza_Riga > Fine_Pagina Then
-                    i_save = i
-                    j_save = j
-                    e.HasMorePages = True
-                    PageNumber += 1
-                    Exit Sub
-                End If
-                Dim Row_Lavoro As DataRowView = View_Lavori(j)
-                Dim Celle() As String = {String.Empty, Row_Lavoro("Nome_Lavoro").ToString, Row_Lavoro("Descrizione_Lavoro").ToString, String.Empty}
-                If Not IsDBNull(Row_Lavoro("Data_Lavoro")) Then Celle(0) = CDate(Row_Lavoro("Data_Lavoro")).ToShortDateString
-                If Not IsDBNull(Row_Lavoro("Tempo_Lavoro")) Then Celle(3) = Get_Time_From_Minuti(CInt(CDate(Row_Lavoro("Tempo_Lavoro")).TimeOfDay.TotalMinutes))
-                e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X, Point_Cursore.Y, Dimensione.X, Altezza_Riga)
-                For Indice_Colonna As Integer = 0 To Celle.Length - 1
-                    Dim Fine_Colonna As Integer = Dimensione.X
-                    If Indice_Colonna < Celle.Length - 1 Then Fine_Colonna = Colonne(Indice_Colonna + 1)
-                    e.Graphics.DrawString(Celle(Indice_Colonna), CarattereStampa, Brushes.Black, New RectangleF(Point_Cursore.X + Colonne(Indice_Colonna) + 5, Point_Cursore.Y + 4, Fine_Colonna - Colonne(Indice_Colonna) - 10, Altezza_Riga - 4), Fmt_Cella)
-                Next Indice_Colonna
-                Point_Cursore.Y += Altezza_Riga
-            Next j
-            j_save = 0
-
-            e.Graphics.DrawString("Totale utente", Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(2) + 5, Point_Cursore.Y + 4)
-            e.Graphics.DrawString(Get_Time_From_Minuti(CInt(Tot_Tempo_Utente.TotalMinutes)), Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(3) + 5, Point_Cursore.Y + 4)
-            Point_Cursore.Y += Altezza_Riga
-        Next i
-
-        'TOTALE ATTIVITA
-        If Point_Cursore.Y + 2 * Altezza_Riga > Fine_Pagina Then
-            i_save = Num_Utenti
-            e.HasMorePages = True
-            PageNumber += 1
-            Exit Sub
-        End If
-        Stampa_Striscia(e, My.Resources.table_foot_c1, My.Resources.table_foot_c2, My.Resources.table_foot_c3, Point_Cursore.Y + 1)
-        Point_Cursore.Y += My.Resources.table_foot_c3.Height + 10
-        e.Graphics.FillRectangle(Brushes.LightYellow, Point_Cursore.X + Colonne(2), Point_Cursore.Y, Dimensione.X - Colonne(2), Altezza_Riga)
-        e.Graphics.DrawRectangle(Pens.Gray, Point_Cursore.X + Colonne(2), Point_Cursore.Y, Dimensione.X - Colonne(2), Altezza_Riga)
-        e.Graphics.DrawString("Totale attività", Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(2) + 5, Point_Cursore.Y + 4)
-        e.Graphics.DrawString(Get_Time_From_Minuti(CInt(Tot_Tempo.TotalMinutes)), Font_Normale_Bold, Brushes.DarkBlue, Point_Cursore.X + Colonne(3) + 5, Point_Cursore.Y + 4)
-
-        Inizializza_Stampa()
+            Inizializza_Stampa()
+        End Using
     End Sub
 
 #End Region
