@@ -8,6 +8,7 @@ Public Class AttivitaTests
     Public Sub The_list_filters_by_state_area_period_and_search_text()
         Dim web As Integer = Nuova_Area("WEB", "ACME")
         Dim erp As Integer = Nuova_Area("ERP", "BETA")
+        Dim crm As Integer = Nuova_Area("CRM", "GAMMA")
         Nuova_Attivita("Portale", web, "In Corso", New Date(2026, 3, 10), "Sito del cliente")
         Nuova_Attivita("Magazzino", erp, "Sospesa", New Date(2026, 3, 20))
         Nuova_Attivita("Fatturazione", erp, "Chiusa", New Date(2025, 7, 1))
@@ -35,6 +36,10 @@ Public Class AttivitaTests
                                         End Sub)
         frm.SelezionaArea_Button.PerformClick()
         Assert.Equal({"Portale"}, elenco())
+        ' An area with no activities leaves nothing to edit.
+        frm.Filtro_AreaComboBox.SelectedValue = crm
+        Assert.Empty(elenco())
+        Assert.False(frm.Modifica_AttivitaToolStripButton.Enabled)
         frm.Area_AttivitaCheckBox.Checked = True
 
         frm.Tutto_CalendarioCheckBox.Checked = False

@@ -110,6 +110,10 @@ Public Class UtentiTests
         Assert.Equal("Lavoro 1", lavoro)
         Assert.Equal({"Supporto"}, sospese)
         Assert.Equal("Attività modificata.", esito)
+
+        ' With no user listed there is no sheet to open.
+        frm.RicercaTextBox.Text = "nessuno"
+        frm.Attivita_UtenteToolStripButton.PerformClick()
     End Sub
 
     <Fact>
