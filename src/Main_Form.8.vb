@@ -652,7 +652,7 @@ Partial Public Class Main_Form
             Filtro_MeseLabel.Visible = False
             Filtro_AnnoNumericUpDown.Visible = False
             Filtro_AnnoLabel.Visible = False
-            DirectCast(CalendarioTemporaleXpTaskBox, Control).Height = 75
+            CalendarioTemporaleXpTaskBox.Height = 75
         Else
             Filtro.Set_Anno(Scheda, CInt(Filtro_AnnoNumericUpDown.Value))
             Filtro.Set_Mese(Scheda, Filtro_MeseComboBox.SelectedIndex)
@@ -660,7 +660,7 @@ Partial Public Class Main_Form
             Filtro_MeseLabel.Visible = True
             Filtro_AnnoNumericUpDown.Visible = True
             Filtro_AnnoLabel.Visible = True
-            DirectCast(CalendarioTemporaleXpTaskBox, Control).Height = 170
+            CalendarioTemporaleXpTaskBox.Height = 170
         End If
         Filtro.Set_Filtro(Scheda, objData.AttivitaBindingSource)
         Set_Attivita_Navigator()
@@ -673,12 +673,12 @@ Partial Public Class Main_Form
             Filtro.Set_Cod_Area(Scheda, 0)
             Filtro_AreaComboBox.Visible = False
             Area_AttivitaLabel.Visible = False
-            DirectCast(AreaSviluppoXpTaskBox, Control).Height = 75
+            AreaSviluppoXpTaskBox.Height = 75
         Else
             Filtro.Set_Cod_Area(Scheda, CInt(Filtro_AreaComboBox.SelectedValue))
             Filtro_AreaComboBox.Visible = True
             Area_AttivitaLabel.Visible = True
-            DirectCast(AreaSviluppoXpTaskBox, Control).Height = 130
+            AreaSviluppoXpTaskBox.Height = 130
         End If
         Filtro.Set_Filtro(Scheda, objData.AttivitaBindingSource)
         Set_Attivita_Navigator()
