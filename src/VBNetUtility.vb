@@ -34,7 +34,7 @@ Module VBNetUtility
     ''' lower case. Any other code returns an empty string.
     ''' </summary>
     Public Function Formatta_Stringa(ByVal Testo As String, ByVal TypeConversion As Integer) As String
-        Dim E_Mail As String = String.Empty
+        Dim Testo_Formattato As String = String.Empty
         Select Case TypeConversion
             Case 0
                 Dim Parole() As String = Testo.Split(" ".ToCharArray)
@@ -44,25 +44,25 @@ Module VBNetUtility
                     ' e.g. "  via   ROMA" becomes "Via Roma".
                     If Parole(i).ToString.Length > 0 Then
                         If i = 0 Then
-                            E_Mail = Parole(i).ToString.Substring(0, 1).ToUpper & Parole(i).ToString.Substring(1).ToLower
+                            Testo_Formattato = Parole(i).ToString.Substring(0, 1).ToUpper & Parole(i).ToString.Substring(1).ToLower
                         Else
-                            E_Mail = E_Mail & " " & Parole(i).ToString.Substring(0, 1).ToUpper & Parole(i).ToString.Substring(1).ToLower
+                            Testo_Formattato = Testo_Formattato & " " & Parole(i).ToString.Substring(0, 1).ToUpper & Parole(i).ToString.Substring(1).ToLower
                         End If
                     End If
                 Next
                 ' If the first piece was empty, the next word was added with a leading space,
                 ' which is removed here.
-                If E_Mail.Length > 0 Then
-                    If E_Mail.Substring(0, 1).Equals(" ") Then
-                        E_Mail = E_Mail.Substring(1)
+                If Testo_Formattato.Length > 0 Then
+                    If Testo_Formattato.Substring(0, 1).Equals(" ") Then
+                        Testo_Formattato = Testo_Formattato.Substring(1)
                     End If
                 End If
             Case 1
-                E_Mail = Testo.ToUpper
+                Testo_Formattato = Testo.ToUpper
             Case 2
-                E_Mail = Testo.ToLower
+                Testo_Formattato = Testo.ToLower
         End Select
-        Return E_Mail.Trim()
+        Return Testo_Formattato.Trim()
     End Function
 
     ''' <summary>
