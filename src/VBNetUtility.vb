@@ -42,11 +42,11 @@ Module VBNetUtility
                 For i As Integer = 0 To Numero_Elementi
                     ' Empty pieces come from repeated spaces. Skipping them collapses the spaces,
                     ' e.g. "  via   ROMA" becomes "Via Roma".
-                    If Parole(i).ToString.Length > 0 Then
+                    If Parole(i).Length > 0 Then
                         If i = 0 Then
-                            Testo_Formattato = Parole(i).ToString.Substring(0, 1).ToUpper & Parole(i).ToString.Substring(1).ToLower
+                            Testo_Formattato = Parole(i).Substring(0, 1).ToUpper & Parole(i).Substring(1).ToLower
                         Else
-                            Testo_Formattato = Testo_Formattato & " " & Parole(i).ToString.Substring(0, 1).ToUpper & Parole(i).ToString.Substring(1).ToLower
+                            Testo_Formattato = Testo_Formattato & " " & Parole(i).Substring(0, 1).ToUpper & Parole(i).Substring(1).ToLower
                         End If
                     End If
                 Next
