@@ -349,11 +349,7 @@ Public Class SchedaUtente_Form
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If Valida_Form() = True Then
-            If popola_Utente() = False OrElse popola_Contatto() = False Then
-                Me.DialogResult = Windows.Forms.DialogResult.None
-            Else
-                Me.DialogResult = Windows.Forms.DialogResult.OK
-            End If
+            If popola_Utente() AndAlso popola_Contatto() Then Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = Windows.Forms.DialogResult.None
         End If
