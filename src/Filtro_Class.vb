@@ -182,18 +182,18 @@ Public Class Filtro_Class
             If Not String.IsNullOrEmpty(Me.Chiave_Ricerca(Indice)) Then
                 If String.IsNullOrEmpty(filtro) Then
                     Select Case scheda
-                        ' Single quotes are doubled so the text stays inside the literal, e.g.
-                        ' D'Angelo becomes 'D''Angelo'. The % on both sides matches the key
-                        ' anywhere in the column.
-                        Case "ATT" : filtro = "(Nome_Attivita LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%' OR Descrizione_Attivita LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%')"
-                        Case "CON" : filtro = "Intestazione_Contatto LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%'"
-                        Case "UTE" : filtro = "(Nome_Utente LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%' OR Cognome_Utente LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%')"
+                        ' Testo_Like keeps the key inside the literal, e.g. D'Angelo becomes
+                        ' 'D''Angelo', and makes brackets and wildcards match themselves. The % on
+                        ' both sides matches the key anywhere in the column.
+                        Case "ATT" : filtro = "(Nome_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Descrizione_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
+                        Case "CON" : filtro = "Intestazione_Contatto LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%'"
+                        Case "UTE" : filtro = "(Nome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Cognome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
                     End Select
                 Else
                     Select Case scheda
-                        Case "ATT" : filtro &= " AND (Nome_Attivita LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%' OR Descrizione_Attivita LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%')"
-                        Case "CON" : filtro &= "AND Intestazione_Contatto LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%'"
-                        Case "UTE" : filtro &= " AND (Nome_Utente LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%' OR Cognome_Utente LIKE '%" & Me.Chiave_Ricerca(Indice).Replace("'", "''") & "%')"
+                        Case "ATT" : filtro &= " AND (Nome_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Descrizione_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
+                        Case "CON" : filtro &= "AND Intestazione_Contatto LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%'"
+                        Case "UTE" : filtro &= " AND (Nome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Cognome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
                     End Select
                 End If
             End If

@@ -406,9 +406,9 @@ Public Class SchedaAttivitaUtente_Form
 
         '   Filtro di ricerca - inserisce la stringa di ricerca su nome e descrizione attività
         If Not String.IsNullOrEmpty(RicercaTextBox.Text) Then
-            ' Single quotes are doubled so the typed text stays inside the quoted literal of the
-            ' filter expression.
-            Dim testoRicerca As String = RicercaTextBox.Text.Replace("'", "''")
+            ' The typed text stays inside the quoted literal of the filter expression, and its
+            ' brackets and wildcards match themselves.
+            Dim testoRicerca As String = Testo_Like(RicercaTextBox.Text)
             filtro = filtro & " AND " & "(Nome_Attivita LIKE '%" & testoRicerca & "%' OR Descrizione_Attivita LIKE '%" & testoRicerca & "%')"
         End If
 

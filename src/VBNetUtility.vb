@@ -23,6 +23,14 @@ Module VBNetUtility
     End Sub
 
     ''' <summary>
+    ''' Puts a search text inside a quoted LIKE pattern: single quotes are doubled, and brackets
+    ''' and the wildcards * and % are enclosed in brackets, so each matches itself.
+    ''' </summary>
+    Public Function Testo_Like(ByVal Testo As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(Testo.Replace("'", "''"), "[\[\]*%]", "[$0]")
+    End Function
+
+    ''' <summary>
     ''' Writes to the default instance of Main_Form, so that form must already be loaded.
     ''' </summary>
     Public Sub Set_StatusMess(ByVal mess As String)

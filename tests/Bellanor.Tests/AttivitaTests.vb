@@ -9,7 +9,7 @@ Public Class AttivitaTests
         Dim web As Integer = Nuova_Area("WEB", "ACME")
         Dim erp As Integer = Nuova_Area("ERP", "BETA")
         Dim crm As Integer = Nuova_Area("CRM", "GAMMA")
-        Nuova_Attivita("Portale", web, "In Corso", New Date(2026, 3, 10), "Sito del cliente")
+        Nuova_Attivita("Portale", web, "In Corso", New Date(2026, 3, 10), "Sito del cliente [v2]")
         Nuova_Attivita("Magazzino", erp, "Sospesa", New Date(2026, 3, 20))
         Nuova_Attivita("Fatturazione", erp, "Chiusa", New Date(2025, 7, 1))
         Dim frm As Main_Form = Avvia()
@@ -54,6 +54,9 @@ Public Class AttivitaTests
         frm.Tutto_CalendarioCheckBox.Checked = True
 
         frm.RicercaTextBox.Text = "cliente"
+        Assert.Equal({"Portale"}, elenco())
+        ' Brackets and wildcards are searched as typed.
+        frm.RicercaTextBox.Text = "[v2]"
         Assert.Equal({"Portale"}, elenco())
     End Sub
 

@@ -82,12 +82,12 @@ Public Class UtentiTests
         Dim id As Integer = Nuovo_Utente("lbianchi", "Luca", "Bianchi")
         Dim area As Integer = Nuova_Area("WEB", "ACME")
         Nuovi_Lavori(Nuova_Attivita("Supporto", area, "Sospesa"), 2, "1.00", id)
-        Nuovi_Lavori(Nuova_Attivita("Migrazione", area), 2, "1.00", id)
+        Nuovi_Lavori(Nuova_Attivita("Migrazione", area, descrizione:="Server [2026]"), 2, "1.00", id)
         Nuova_Attivita("Formazione", area)
         Dim frm As Main_Form = Avvia()
         frm.GestioneTabControl.SelectedTab = frm.UTE_TabPage
         Seleziona(frm.UtentiDataGridView, "Nome_UtenteColumn", "Luca")
-        Dim lavorate, sospese As String()
+        Dim lavorate, sospese, cercate As String()
         Dim esito As String = "", lavoro As String = ""
         Rispondi(Of SchedaAttivitaUtente_Form)(Sub(scheda)
                                                    Dim elenco As Func(Of String()) = Function() scheda.AttivitaDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Nome_AttivitaColumn").Value)).ToArray()
@@ -96,6 +96,9 @@ Public Class UtentiTests
                                                    scheda.Sospese_AttivitaRadioButton.Checked = True
                                                    sospese = elenco()
                                                    scheda.Tutte_AttivitaRadioButton.Checked = True
+                                                   scheda.RicercaTextBox.Text = "[2026]"
+                                                   cercate = elenco()
+                                                   scheda.RicercaTextBox.Text = ""
                                                    scheda.Modifica_AttivitaToolStripButton.PerformClick()
                                                    esito = Stato(frm)
                                                    scheda.Close()
@@ -109,6 +112,7 @@ Public Class UtentiTests
         Assert.Equal({"Supporto", "Migrazione"}, lavorate)
         Assert.Equal("Lavoro 1", lavoro)
         Assert.Equal({"Supporto"}, sospese)
+        Assert.Equal({"Migrazione"}, cercate)
         Assert.Equal("Attività modificata.", esito)
 
         ' With no user listed there is no sheet to open.
