@@ -180,20 +180,21 @@ Public Class Filtro_Class
             ' Only ATT, CON and UTE have search columns. For PRE and FES the search key is
             ' ignored.
             If Not String.IsNullOrEmpty(Me.Chiave_Ricerca(Indice)) Then
+                Dim chiave As String = Testo_Like(Me.Chiave_Ricerca(Indice))
                 If String.IsNullOrEmpty(filtro) Then
                     Select Case scheda
-                        ' Testo_Like keeps the key inside the literal, e.g. D'Angelo becomes
-                        ' 'D''Angelo', and makes brackets and wildcards match themselves. The % on
-                        ' both sides matches the key anywhere in the column.
-                        Case "ATT" : filtro = "(Nome_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Descrizione_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
-                        Case "CON" : filtro = "Intestazione_Contatto LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%'"
-                        Case "UTE" : filtro = "(Nome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Cognome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
+                        ' chiave stays inside the literal, e.g. D'Angelo becomes 'D''Angelo', and
+                        ' its brackets and wildcards match themselves. The % on both sides matches
+                        ' the key anywhere in the column.
+                        Case "ATT" : filtro = "(Nome_Attivita LIKE '%" & chiave & "%' OR Descrizione_Attivita LIKE '%" & chiave & "%')"
+                        Case "CON" : filtro = "Intestazione_Contatto LIKE '%" & chiave & "%'"
+                        Case "UTE" : filtro = "(Nome_Utente LIKE '%" & chiave & "%' OR Cognome_Utente LIKE '%" & chiave & "%')"
                     End Select
                 Else
                     Select Case scheda
-                        Case "ATT" : filtro &= " AND (Nome_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Descrizione_Attivita LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
-                        Case "CON" : filtro &= "AND Intestazione_Contatto LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%'"
-                        Case "UTE" : filtro &= " AND (Nome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%' OR Cognome_Utente LIKE '%" & Testo_Like(Me.Chiave_Ricerca(Indice)) & "%')"
+                        Case "ATT" : filtro &= " AND (Nome_Attivita LIKE '%" & chiave & "%' OR Descrizione_Attivita LIKE '%" & chiave & "%')"
+                        Case "CON" : filtro &= "AND Intestazione_Contatto LIKE '%" & chiave & "%'"
+                        Case "UTE" : filtro &= " AND (Nome_Utente LIKE '%" & chiave & "%' OR Cognome_Utente LIKE '%" & chiave & "%')"
                     End Select
                 End If
             End If
